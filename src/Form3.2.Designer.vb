@@ -1,0 +1,51 @@
+Partial Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mc_ch23 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch28 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch12 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch27 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch22 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch26 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch15 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch21 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch14 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch19 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch11 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch13 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch10 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch18 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch9 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch17 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch8 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch7 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch6 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch4 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch5 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch1 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch2 As System.Windows.Forms.CheckBox
+    Friend WithEvents mc_ch3 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch32 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch30 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch31 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch20 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch29 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch16 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch28 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch24 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch25 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch12 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch27 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch23 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch26 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch15 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch22 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch6 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch21 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch14 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch13 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch11 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch19 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch5 As System.Windows.Forms.CheckBox
+    Friend WithEvents ramp_ch18 As System.Windows.Forms.CheckBox
+End Class
