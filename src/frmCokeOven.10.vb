@@ -77,6 +77,98 @@ Public Function Write_Segment_rev1(ByVal cmd As String, ByVal items As String, B
         Catch ex2 As System.IO.IOException
         End Try
     End Function
+''' <summary>
+''' Sends one read frame (STX, address, RD, segment and item, count, ETX, checksum, NUL) and fills
+''' Data_Array with one value per item from the checked reply. On a timeout, a closed port, a bad
+''' checksum or a refusal, Flag_PortErr_PyrometerErrCode is set and Data_Array stays empty.
+''' </summary>
+Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, ByVal strBaud As Integer, ByVal strAdd As String, ByVal ComPort As System.IO.Ports.SerialPort) As Boolean
+        Data_Array.Clear()
+        Flag_PortErr_PyrometerErrCode = True
+        strRecdValue = ""
+        PortExpCd = 0
+        Add = Hex(strAdd)
+        If Len(Add) = 1 Then Add = "0" + Add
+        strData = Add + "RD" + cmd + items
+        strcmd = Chr(2) & strData & Chr(3) & getChecksum(strData) & Chr(0)
+        Try
+            ComPort.DiscardInBuffer()
+            ComPort.Write(strcmd)
+            Thread.Sleep(50)
+            strRecdValue = ComPort.ReadLine()
+            If Not ReplyIsValid(strRecdValue) OrElse Mid(strRecdValue, 4, 2) <> "RD" Then Return False
+            ' Values start at position start, INCRT hex digits each. The model name (segment 14)
+            ' is text up to ETX, and the version (segment 19) stays as its digits.
+            For i As Integer = 0 To HexToNo(Mid(items, 1, 1)) * 16 + HexToNo(Mid(items, 2, 1)) - 1
+                If Mid(cmd, 1, 2) = "0E" Then
+                    Data_Array.Add(Mid(strRecdValue, start, InStr(strRecdValue, Chr(3)) - start))
+                ElseIf Mid(cmd, 1, 2) = "13" Then
+                    Data_Array.Add(Mid(strRecdValue, start + i * INCRT, INCRT))
+                Else
+                    Data_Array.Add(ConvertHexadecimalToDecimal(Mid(strRecdValue, start + i * INCRT, INCRT)))
+                End If
+            Next
+            Flag_PortErr_PyrometerErrCode = False
+        Catch ex As UnauthorizedAccessException
+            PortExpCd = 1
+        Catch ex As InvalidOperationException
+            PortExpCd = 2
+        Catch ex1 As TimeoutException
+            PortExpCd = 3
+        Catch ex2 As System.IO.IOException
+        End Try
+        Return Not Flag_PortErr_PyrometerErrCode
+    End Function
+    ''' <summary>
+    ''' Reads stored event n (day, month, year, hour, minute, temperature) and returns the raw
+    ''' reply, or an empty string when the read failed.
+    ''' </summary>
+    Public Function Read_Segment_rev11(ByVal cmd As String, ByVal n As Integer, ByVal strBaud As Integer, ByVal strAdd As String, ByVal ComPort As System.IO.Ports.SerialPort) As String
+        Read_Segment_rev1(cmd & Hex(n).PadLeft(2, "0"c), "06", strBaud, strAdd, ComPort)
+        Return strRecdValue
+    End Function
+    ''' <summary>
+    ''' Lists the stored events of list1 in ListView1 and keeps each as "S/No,Date,Time,Temperature"
+    ''' in readTempArray, the lines the CVT tables read.
+    ''' </summary>
+    Private Sub readBlockWise()
+        ListView1.Items.Clear()
+        readTempArray.Clear()
+        For n As Integer = 0 To list1.Count - 1
+            Dim v(5) As String
+            For i As Integer = 0 To 5
+                v(i) = ConvertHexadecimalToDecimal(Mid(list1(n), start + i * INCRT, INCRT))
+            Next
+            Dim row As ListViewItem = ListView1.Items.Add(CStr(n + 1))
+            row.SubItems.Add(v(0).PadLeft(2, "0"c) & "/" & v(1).PadLeft(2, "0"c) & "/" & v(2))
+            row.SubItems.Add(v(3).PadLeft(2, "0"c) & ":" & v(4).PadLeft(2, "0"c))
+            row.SubItems.Add(v(5))
+            readTempArray.Add(row.Text & "," & row.SubItems(1).Text & "," & row.SubItems(2).Text & "," & v(5))
+        Next
+        ListView1.Visible = True
+    End Sub
+    ''' <summary>
+    ''' True for the meter's acknowledgement (ACK between address and ETX, with a good checksum);
+    ''' False for its refusal (NAK) or for no reply.
+    ''' </summary>
+    Private Function CheckAcknowledgement(ByVal reply As String) As Boolean
+        Return ReplyIsValid(reply) AndAlso Mid(reply, 4, 1) = Chr(6)
+    End Function
+    ''' <summary>
+    ''' A reply frame is STX, data, ETX and two checksum digits, the checksum formed over the data as
+    ''' for the frames sent.
+    ''' </summary>
+    Private Function ReplyIsValid(ByVal reply As String) As Boolean
+        Dim etx As Integer = InStr(reply, Chr(3))
+        If Mid(reply, 1, 1) <> Chr(2) OrElse etx < 4 OrElse Len(reply) <> etx + 2 Then Return False
+        Return CheckSum(Mid(reply, etx + 1, 2)) = CheckSum(getChecksum(Mid(reply, 2, etx - 2)))
+    End Function
+    ''' <summary>
+    ''' Asks the meter to erase its stored events by writing 0 to their count (segment 30, item 0).
+    ''' </summary>
+    Private Sub Write_Segment_ForClearMem()
+        Write_Segment_rev1(cmd_ReadSegment30 & "01", "0", 19200, DeviceAdd, spMeter)
+    End Sub
     Private Sub cmbUnit_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbUnit.SelectionChangeCommitted
         Flag_Read = False
         Flag_Write_Unit = True
