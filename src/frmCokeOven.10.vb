@@ -129,7 +129,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
     End Function
     ''' <summary>
     ''' Lists the stored events of list1 in ListView1 and keeps each as "S/No,Date,Time,Temperature"
-    ''' in readTempArray, the lines the CVT tables read.
+    ''' in readTempArray, the lines the CVT tables read, and shows the list in its panel.
     ''' </summary>
     Private Sub readBlockWise()
         ListView1.Items.Clear()
@@ -146,6 +146,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
             readTempArray.Add(row.Text & "," & row.SubItems(1).Text & "," & row.SubItems(2).Text & "," & v(5))
         Next
         ListView1.Visible = True
+        XpPanel2.Visible = True
     End Sub
     ''' <summary>
     ''' True for the meter's acknowledgement (ACK between address and ETX, with a good checksum);
@@ -502,7 +503,6 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
                 .Parity = System.IO.Ports.Parity.None
                 .DataBits = 8
                 .StopBits = System.IO.Ports.StopBits.One
-                .ReceivedBytesThreshold = 1024
                 ' NUL ends each reply, so ReadLine returns one complete frame.
                 .NewLine = Chr(0)
                 .ReadTimeout = 200

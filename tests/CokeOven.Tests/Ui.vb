@@ -63,4 +63,13 @@ Public Module Ui
         Return window
     End Function
 
+    ''' <summary>Connect on port, then Get Data; returns the messages shown.</summary>
+    Public Function ConnectAndGetData(ByVal window As Coke_Oven.frmCokeOven, ByVal port As String) As List(Of String)
+        window.cmbPortNames.SelectedItem = port
+        Dim messages As List(Of String) = Answering(Sub() window.btnConnectNew.PerformClick())
+        messages.AddRange(Answering(Sub() window.Button8.PerformClick()))
+        Pump(300)
+        Return messages
+    End Function
+
 End Module
