@@ -1,0 +1,75 @@
+Imports System.Reflection
+
+Public Class SettingsTests
+
+    ''' <summary>Raises a control's event as a user's action does (Protected OnXxx).</summary>
+    Private Shared Sub Raise(ByVal control As Control, ByVal handler As String)
+        control.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        Ui.Pump(300)
+    End Sub
+
+    ''' <summary>A second meter window that reads the meter again.</summary>
+    Private Shared Function ReadAgain(ByVal meter As Pty) As Coke_Oven.frmCokeOven
+        Dim window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
+        Ui.ConnectAndGetData(window, meter.Port)
+        Return window
+    End Function
+
+    <Fact>
+    Public Sub ChoosingFahrenheitWritesTheUnitAndShowsTheRangeConverted()
+        Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
+            Ui.ConnectAndGetData(window, meter.Port)
+            window.cmbUnit.SelectedIndex = 1
+            Raise(window.cmbUnit, "OnSelectionChangeCommitted")
+            Assert.Equal("1112°F...2912°F", window.txt_basicrange.Text)
+            Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)
+                Assert.Equal("°F", later.cmbUnit.Text)
+                Assert.Equal("1112°F...2912°F", later.txt_basicrange.Text)
+                Assert.Equal("77°F", later.txt_inttemp.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingAClearTimeWritesItsCode()
+        Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
+            Ui.ConnectAndGetData(window, meter.Port)
+            window.cmb_tCL1.SelectedIndex = 5
+            Raise(window.cmb_tCL1, "OnSelectionChangeCommitted")
+            Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)
+                Assert.Equal("100 mSec", later.cmb_tCL1.Text)
+            End Using
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData(0.85, 0.85)>
+    <InlineData(1.5, 0.95)>
+    Public Sub AnEmissivityIsWrittenUnlessTheMeterRefusesIt(ByVal entered As Decimal, ByVal kept As Decimal)
+        Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
+            Ui.ConnectAndGetData(window, meter.Port)
+            window.txt_emiss.Value = entered
+            Raise(window.txt_emiss, "OnClick")
+            Dim emissArray As ArrayList = CType(GetType(Coke_Oven.frmCokeOven).GetField("Emiss_Array", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window), ArrayList)
+            Assert.Equal(kept, CDec(emissArray(0)))
+            Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)
+                Assert.Equal(kept, later.txt_emiss.Value)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearDataFromMemoryErasesTheMetersEvents()
+        Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
+            Ui.ConnectAndGetData(window, meter.Port)
+            window.TabControl1.SelectedIndex = 1
+            Assert.Equal({"Pyrometer Memory Cleared"}, Ui.Answering(Sub() window.Button7.PerformClick()))
+            Assert.Empty(window.ListView1.Items)
+            Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)
+                Assert.Empty(later.ListView1.Items)
+                Assert.Equal(" This Seems there is No Data InSide Memory", later.ToolStripStatusLabel1.Text)
+            End Using
+        End Using
+    End Sub
+
+End Class
