@@ -47,7 +47,47 @@ Partial Public Class frmCokeOven
         rdBtnD.Checked = False
         rdMethod1.Checked = False
         rdMethod2.Checked = False
+        rdMethod3.Checked = False
+        rdMethod4.Checked = False
+        rdBtnMethod1DobBattery.Checked = False
+        rdBtnMethod2DobBattery.Checked = False
+        rdBtnMethod3DobBattery.Checked = False
+        rdBtnMethod4DobBattery.Checked = False
+    End Sub
+
+    ''' <summary>
+    ''' Switches to the single-battery layout: the cycle panel enabled, the battery and method panels
+    ''' shown, the battery pairs and double methods hidden, and every earlier choice cleared.
+    ''' </summary>
+    Private Sub rdBtnSingleBattery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnSingleBattery.Click
+        ListView1.Visible = True
+        XpPanel2.Visible = True
+        ListView2.Visible = False
+        ListView3.Visible = False
+        ListView4.Visible = False
+        XpPanelListView2.Visible = False
+        XpPanelListView3.Visible = False
+        XpPanelListView4.Visible = False
+        Panel3.Visible = True
+        Panel4.Visible = True
+        Panel5.Visible = False
+        Panel6.Visible = False
+        Panel2.Enabled = True
+        Panel3.Enabled = False
+        Panel4.Enabled = False
+        rdBtn1Cycle.Checked = False
+        rdBtn2Cycle.Checked = False
+        rdBtnA.Checked = False
+        rdBtnB.Checked = False
+        rdBtnC.Checked = False
+        rdBtnD.Checked = False
+        rdBtnAtoB.Checked = False
+        rdBtnBtoA.Checked = False
+        rdBtnCtoD.Checked = False
+        rdBtnDtoC.Checked = False
         rdMethod1.Checked = False
+        rdMethod2.Checked = False
+        rdMethod3.Checked = False
         rdMethod4.Checked = False
         rdBtnMethod1DobBattery.Checked = False
         rdBtnMethod2DobBattery.Checked = False
@@ -68,7 +108,7 @@ Partial Public Class frmCokeOven
         rdBtnD.Checked = False
         rdMethod1.Checked = False
         rdMethod2.Checked = False
-        rdMethod1.Checked = False
+        rdMethod3.Checked = False
         rdMethod4.Checked = False
         rdBtnMethod1DobBattery.Checked = False
         rdBtnMethod2DobBattery.Checked = False
@@ -85,7 +125,7 @@ Partial Public Class frmCokeOven
         rdBtnD.Checked = False
         rdMethod1.Checked = False
         rdMethod2.Checked = False
-        rdMethod1.Checked = False
+        rdMethod3.Checked = False
         rdMethod4.Checked = False
         rdBtnMethod1DobBattery.Checked = False
         rdBtnMethod2DobBattery.Checked = False

@@ -108,7 +108,7 @@ Partial Public Class frmCokeOven
                 For i = 0 To 56 Step 2
                     SplitLine = Split(readTempArray(q), ",")  'thermo1
                     ListView4.Items(a).SubItems(2).Text = SplitLine(3)
-                    q = q + 1
+                    q = q - 1
                     a = a + 2
                 Next
                 q = 29
@@ -133,7 +133,7 @@ Partial Public Class frmCokeOven
                 For i = 1 To 56 Step 2
                     SplitLine = Split(readTempArray(q), ",")  'thermo4
                     ListView3.Items(g).SubItems(1).Text = SplitLine(3)
-                    q = q + 1
+                    q = q - 1
                     g = g + 2
                 Next
                 q = 0

@@ -138,7 +138,7 @@ Partial Public Class frmCokeOven
                     SplitLine = Split(readTempArray(i), ",")
 
                     ListView4.Items(m).SubItems(2).Text = SplitLine(3)
-                    i = i + 1
+                    i = i - 1
                 Next
 
                 Dim l As Integer
@@ -159,7 +159,7 @@ Partial Public Class frmCokeOven
                     SplitLine = Split(readTempArray(i), ",")
 
                     ListView3.Items(k).SubItems(1).Text = SplitLine(3)
-                    i = i + 1
+                    i = i - 1
                 Next
 
                 l = 0
