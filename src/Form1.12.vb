@@ -26,10 +26,10 @@ Partial Public Class Form1
             ' present.
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             ' A ramp position is refused while the sequence already holds one of the M entries
             ' above.
@@ -43,10 +43,10 @@ Partial Public Class Form1
                 ' message is the one shown.
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                 list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                 list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                 list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 ' A ramp position is likewise refused while any of the listed C entries is
                 ' present.
@@ -85,10 +85,10 @@ Partial Public Class Form1
         If ramp_ch21.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -96,10 +96,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                 list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                 list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                 list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -130,10 +130,10 @@ Partial Public Class Form1
         If ramp_ch22.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                           list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                           list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                           list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                           list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -141,10 +141,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                 list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                 list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                 list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -175,10 +175,10 @@ Partial Public Class Form1
         If ramp_ch23.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                           list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                           list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                           list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                           list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -186,10 +186,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                 list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                 list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                 list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -219,10 +219,10 @@ Partial Public Class Form1
         If ramp_ch24.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                           list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                           list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                           list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                           list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -230,10 +230,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                 list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                 list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                 list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -262,10 +262,10 @@ Partial Public Class Form1
         If ramp_ch25.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -273,10 +273,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                   list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                  list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                  list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                   list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                   list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -305,10 +305,10 @@ Partial Public Class Form1
         If ramp_ch26.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -316,10 +316,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                   list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                  list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                  list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                   list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                   list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -348,10 +348,10 @@ Partial Public Class Form1
         If ramp_ch27.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -359,10 +359,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                   list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                  list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                  list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                   list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                   list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")
@@ -391,10 +391,10 @@ Partial Public Class Form1
         If ramp_ch28.Checked = True Then
             J = list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                             list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,")
             If J = True Then
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -402,10 +402,10 @@ Partial Public Class Form1
             Else
                 J = list.Contains(" C-1 ,") Or list.Contains(" C-2 ,") Or list.Contains(" C-3 ,") Or list.Contains(" C-4 ,") Or list.Contains(" C-5 ,") Or _
                                   list.Contains(" C-6 ,") Or list.Contains(" C-7 ,") Or list.Contains(" C-8 ,") Or list.Contains(" C-9 ,") Or list.Contains(" C-10 ,") Or _
-                                  list.Contains(" C-11 ,") Or list.Contains(" C-12,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
-                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20,") Or _
+                                  list.Contains(" C-11 ,") Or list.Contains(" C-12 ,") Or list.Contains(" C-13 ,") Or list.Contains(" C-14 ,") Or list.Contains(" C-15 ,") Or _
+                                  list.Contains(" C-16 ,") Or list.Contains(" C-17 ,") Or list.Contains(" C-18 ,") Or list.Contains(" C-19 ,") Or list.Contains(" C-20 ,") Or _
                                   list.Contains(" C-21 ,") Or list.Contains(" C-22 ,") Or list.Contains(" C-23 ,") Or list.Contains(" C-24 ,") Or list.Contains(" C-25 ,") Or _
-                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
+                                  list.Contains(" C-26 ,") Or list.Contains(" C-27 ,") Or list.Contains(" C-28 ,") Or list.Contains(" C-29 ,") Or list.Contains(" C-30 ,") Or _
                                   list.Contains(" C-31 ,") Or list.Contains(" C-32 ,")
                 If J = True Then
                     MsgBox("You can Add only Coke Side Pits Numbers in this Sequence")

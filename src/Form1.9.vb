@@ -117,10 +117,10 @@ Partial Public Class Form1
                 ' here count as a match; an entry written in any other form passes this test.
                 If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                 list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                 list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                 list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                     ' Refusal path: the box is unticked and the list is left unchanged.
@@ -132,10 +132,10 @@ Partial Public Class Form1
                     ' Reached only when none of the listed M- entries is present.
                     If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                     list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                    list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                    list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                    list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                    list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                     list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                    list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                    list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                     list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                         MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                         coke_ch17.Checked = False
@@ -180,10 +180,10 @@ Partial Public Class Form1
 
                 If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
                 list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-                list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-                list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+                list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+                list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
                 list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-                list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+                list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
                 list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                     MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -193,10 +193,10 @@ Partial Public Class Form1
 
                     If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                     list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                    list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                    list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                    list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                    list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                     list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                    list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                    list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                     list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                         MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                         coke_ch18.Checked = False
@@ -230,10 +230,10 @@ Partial Public Class Form1
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -243,10 +243,10 @@ Partial Public Class Form1
 
                 If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                 list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                 list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                 list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                     MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                     coke_ch19.Checked = False
@@ -276,10 +276,10 @@ Partial Public Class Form1
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -289,10 +289,10 @@ Partial Public Class Form1
 
                 If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                 list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                 list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                 list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                     MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                     coke_ch20.Checked = False
@@ -322,10 +322,10 @@ Partial Public Class Form1
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -335,10 +335,10 @@ Partial Public Class Form1
 
                 If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                 list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                 list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                 list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                     MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                     coke_ch21.Checked = False
@@ -368,10 +368,10 @@ Partial Public Class Form1
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -381,10 +381,10 @@ Partial Public Class Form1
 
                 If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                 list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                 list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                 list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                     MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                     coke_ch22.Checked = False
@@ -417,10 +417,10 @@ Partial Public Class Form1
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -432,10 +432,10 @@ Partial Public Class Form1
 
                 If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                 list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                 list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                 list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                     MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                     coke_ch23.Checked = False
@@ -466,10 +466,10 @@ Partial Public Class Form1
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
             list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
-            list.Contains(" M-11 ,") Or list.Contains(" M-12,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
-            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
             list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
-            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
             list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
 
                 MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
@@ -481,10 +481,10 @@ Partial Public Class Form1
 
                 If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
                 list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
-                list.Contains(" R-11 ,") Or list.Contains(" R-12,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
-                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
                 list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
-                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
                 list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
                     MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
                     coke_ch24.Checked = False
@@ -496,6 +496,370 @@ Partial Public Class Form1
             End If
         Else
             list.Remove(" C-24 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    ''' <summary>
+    ''' Coke pits 25 to 32 follow coke_ch24: a tick is refused while the sequence holds a machine-side
+    ''' or ramp-side pit, otherwise it adds " C-N ,"; an untick removes it.
+    ''' </summary>
+    Private Sub coke_ch25_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch25.CheckedChanged
+        If coke_ch25.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch25.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch25.Checked = False
+                Else
+
+                    list.Add(" C-25 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-25 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch26_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch26.CheckedChanged
+        If coke_ch26.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch26.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch26.Checked = False
+                Else
+
+                    list.Add(" C-26 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-26 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch27_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch27.CheckedChanged
+        If coke_ch27.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch27.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch27.Checked = False
+                Else
+
+                    list.Add(" C-27 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-27 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch28_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch28.CheckedChanged
+        If coke_ch28.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch28.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch28.Checked = False
+                Else
+
+                    list.Add(" C-28 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-28 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch29_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch29.CheckedChanged
+        If coke_ch29.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch29.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch29.Checked = False
+                Else
+
+                    list.Add(" C-29 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-29 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch30_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch30.CheckedChanged
+        If coke_ch30.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch30.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch30.Checked = False
+                Else
+
+                    list.Add(" C-30 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-30 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch31_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch31.CheckedChanged
+        If coke_ch31.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch31.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch31.Checked = False
+                Else
+
+                    list.Add(" C-31 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-31 ,")
+        End If
+
+        finalValue = New StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub coke_ch32_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch32.CheckedChanged
+        If coke_ch32.Checked Then
+
+            If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
+            list.Contains(" M-6 ,") Or list.Contains(" M-7 ,") Or list.Contains(" M-8 ,") Or list.Contains(" M-9 ,") Or list.Contains(" M-10 ,") Or _
+            list.Contains(" M-11 ,") Or list.Contains(" M-12 ,") Or list.Contains(" M-13 ,") Or list.Contains(" M-14 ,") Or list.Contains(" M-15 ,") Or _
+            list.Contains(" M-16 ,") Or list.Contains(" M-17 ,") Or list.Contains(" M-18 ,") Or list.Contains(" M-19 ,") Or list.Contains(" M-20 ,") Or _
+            list.Contains(" M-21 ,") Or list.Contains(" M-22 ,") Or list.Contains(" M-23 ,") Or list.Contains(" M-24 ,") Or list.Contains(" M-25 ,") Or _
+            list.Contains(" M-26 ,") Or list.Contains(" M-27 ,") Or list.Contains(" M-28 ,") Or list.Contains(" M-29 ,") Or list.Contains(" M-30 ,") Or _
+            list.Contains(" M-31 ,") Or list.Contains(" M-32 ,") Then
+
+                MsgBox("You can Add only Machin  Side Pits Numbers in this Sequence")
+
+                ' Re-enters this handler through CheckedChanged before the outer call reaches the
+                ' rebuild below.
+                coke_ch32.Checked = False
+            Else
+
+                If list.Contains(" R-1 ,") Or list.Contains(" R-2 ,") Or list.Contains(" R-3 ,") Or list.Contains(" R-4 ,") Or list.Contains(" R-5 ,") Or _
+                list.Contains(" R-6 ,") Or list.Contains(" R-7 ,") Or list.Contains(" R-8 ,") Or list.Contains(" R-9 ,") Or list.Contains(" R-10 ,") Or _
+                list.Contains(" R-11 ,") Or list.Contains(" R-12 ,") Or list.Contains(" R-13 ,") Or list.Contains(" R-14 ,") Or list.Contains(" R-15 ,") Or _
+                list.Contains(" R-16 ,") Or list.Contains(" R-17 ,") Or list.Contains(" R-18 ,") Or list.Contains(" R-19 ,") Or list.Contains(" R-20 ,") Or _
+                list.Contains(" R-21 ,") Or list.Contains(" R-22 ,") Or list.Contains(" R-23 ,") Or list.Contains(" R-24 ,") Or list.Contains(" R-25 ,") Or _
+                list.Contains(" R-26 ,") Or list.Contains(" R-27 ,") Or list.Contains(" R-28 ,") Or list.Contains(" R-29 ,") Or list.Contains(" R-30 ,") Or _
+                list.Contains(" R-31 ,") Or list.Contains(" R-32 ,") Then
+                    MsgBox("You can Add only Ramp Side Pits Numbers in this Sequence")
+                    coke_ch32.Checked = False
+                Else
+
+                    list.Add(" C-32 ,")
+
+                End If
+            End If
+        Else
+            list.Remove(" C-32 ,")
         End If
 
         finalValue = New StringBuilder

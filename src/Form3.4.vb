@@ -442,6 +442,257 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
+    ''' Places the window as Form1_Load places Form1.
+    ''' </summary>
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Left = 100
+        Me.Top = 150
+    End Sub
+
+    ''' <summary>
+    ''' Machine boxes 1 to 15 add or remove " M-N ," as mc_ch17 does and redraw lblDefSeq.
+    ''' </summary>
+    Private Sub mc_ch1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch1.Click
+        If (mc_ch1.Checked) Then
+            list.Add(" M-1 ,")
+        Else
+            list.Remove(" M-1 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch2.Click
+        If (mc_ch2.Checked) Then
+            list.Add(" M-2 ,")
+        Else
+            list.Remove(" M-2 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch3.Click
+        If (mc_ch3.Checked) Then
+            list.Add(" M-3 ,")
+        Else
+            list.Remove(" M-3 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch4.Click
+        If (mc_ch4.Checked) Then
+            list.Add(" M-4 ,")
+        Else
+            list.Remove(" M-4 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch5.Click
+        If (mc_ch5.Checked) Then
+            list.Add(" M-5 ,")
+        Else
+            list.Remove(" M-5 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch6.Click
+        If (mc_ch6.Checked) Then
+            list.Add(" M-6 ,")
+        Else
+            list.Remove(" M-6 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch7.Click
+        If (mc_ch7.Checked) Then
+            list.Add(" M-7 ,")
+        Else
+            list.Remove(" M-7 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch8.Click
+        If (mc_ch8.Checked) Then
+            list.Add(" M-8 ,")
+        Else
+            list.Remove(" M-8 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch9.Click
+        If (mc_ch9.Checked) Then
+            list.Add(" M-9 ,")
+        Else
+            list.Remove(" M-9 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch10.Click
+        If (mc_ch10.Checked) Then
+            list.Add(" M-10 ,")
+        Else
+            list.Remove(" M-10 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch11.Click
+        If (mc_ch11.Checked) Then
+            list.Add(" M-11 ,")
+        Else
+            list.Remove(" M-11 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch12.Click
+        If (mc_ch12.Checked) Then
+            list.Add(" M-12 ,")
+        Else
+            list.Remove(" M-12 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch13.Click
+        If (mc_ch13.Checked) Then
+            list.Add(" M-13 ,")
+        Else
+            list.Remove(" M-13 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch14.Click
+        If (mc_ch14.Checked) Then
+            list.Add(" M-14 ,")
+        Else
+            list.Remove(" M-14 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    Private Sub mc_ch15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mc_ch15.Click
+        If (mc_ch15.Checked) Then
+            list.Add(" M-15 ,")
+        Else
+            list.Remove(" M-15 ,")
+        End If
+
+        finalValue = New System.Text.StringBuilder
+
+        For i As Integer = 0 To list.Count - 1
+            finalValue.Append(list.Item(i))
+        Next
+
+        lblDefSeq.Text = finalValue.ToString
+    End Sub
+
+    ''' <summary>
     ''' Machine boxes add "M-" entries to the same list as the coke boxes, so C and M entries
     ''' interleave in tick order. For example, M-17 ticked before C-20 gives " M-17 , C-20 ,".
     ''' </summary>

@@ -2,12 +2,6 @@ Imports System.Reflection
 
 Public Class SettingsTests
 
-    ''' <summary>Raises a control's event as a user's action does (Protected OnXxx).</summary>
-    Private Shared Sub Raise(ByVal control As Control, ByVal handler As String)
-        control.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
-        Ui.Pump(300)
-    End Sub
-
     ''' <summary>A second meter window that reads the meter again.</summary>
     Private Shared Function ReadAgain(ByVal meter As Pty) As Coke_Oven.frmCokeOven
         Dim window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
@@ -20,7 +14,7 @@ Public Class SettingsTests
         Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
             Ui.ConnectAndGetData(window, meter.Port)
             window.cmbUnit.SelectedIndex = 1
-            Raise(window.cmbUnit, "OnSelectionChangeCommitted")
+            Ui.Raise(window.cmbUnit, "OnSelectionChangeCommitted")
             Assert.Equal("1112°F...2912°F", window.txt_basicrange.Text)
             Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)
                 Assert.Equal("°F", later.cmbUnit.Text)
@@ -35,7 +29,7 @@ Public Class SettingsTests
         Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
             Ui.ConnectAndGetData(window, meter.Port)
             window.cmb_tCL1.SelectedIndex = 5
-            Raise(window.cmb_tCL1, "OnSelectionChangeCommitted")
+            Ui.Raise(window.cmb_tCL1, "OnSelectionChangeCommitted")
             Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)
                 Assert.Equal("100 mSec", later.cmb_tCL1.Text)
             End Using
@@ -49,7 +43,7 @@ Public Class SettingsTests
         Using meter As Pty = Pty.Meter(Pty.Readings(3)), window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
             Ui.ConnectAndGetData(window, meter.Port)
             window.txt_emiss.Value = entered
-            Raise(window.txt_emiss, "OnClick")
+            Ui.Raise(window.txt_emiss, "OnClick")
             Dim emissArray As ArrayList = CType(GetType(Coke_Oven.frmCokeOven).GetField("Emiss_Array", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window), ArrayList)
             Assert.Equal(kept, CDec(emissArray(0)))
             Using later As Coke_Oven.frmCokeOven = ReadAgain(meter)

@@ -55,6 +55,13 @@ Public Module Ui
         Return all
     End Function
 
+    ''' <summary>Raises a control's event as a user's action does (its Protected OnXxx): OnClick
+    ''' ticks or unticks a check box, for one.</summary>
+    Public Sub Raise(ByVal control As Control, ByVal handler As String)
+        control.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, {EventArgs.Empty})
+        Pump(100)
+    End Sub
+
     ''' <summary>Creates a window through the program's own start and shows it.</summary>
     Public Function Open(ParamArray ByVal args() As String) As Form
         Dim window As Form = Coke_Oven.Start.StartForm(args)
