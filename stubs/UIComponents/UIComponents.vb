@@ -109,7 +109,7 @@ Namespace UIComponents
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
             If state = XPPanelState.Collapsed Then
                 height = CaptionHeight
-            Else
+            ElseIf (specified And BoundsSpecified.Height) <> 0 Then
                 expandedHeight = height
             End If
             MyBase.SetBoundsCore(x, y, width, height, specified)
