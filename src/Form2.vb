@@ -52,6 +52,8 @@ Public Class Form2
 
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         getContData = False
+        ' Disposing bw1 ends its loop and closes the port (BW1_Disposed).
+        bw1.Dispose()
     End Sub
 
     ''' <summary>
@@ -86,6 +88,11 @@ Public Class Form2
             ListView1.Items(i).SubItems.Add(Now.TimeOfDay.ToString)
         Next
         Graph_BasicSettingsNew()
+        ' Polls the meter found by OpenComPort's COUNT probe in bw1 until the form closes.
+        Get_ComPorts()
+        OpenComPort(ComNameArray)
+        BW1_start = True
+        bw1.RunWorkerAsync()
     End Sub
 
     Private Sub Graph_BasicSettingsNew()
@@ -389,12 +396,11 @@ Public Class Form2
         Dim maxMc As Double
         Dim maxrmp As Double
 
-        ' Minimums start at 551 and maximums at 0. A side whose readings are all 551 or above
-        ' keeps its old Min text, and one whose readings are all 0 or below keeps its old Max
-        ' text.
-        Dim mincoke As Double = 551
-        Dim minMc As Double = 551
-        Dim minrmp As Double = 551
+        ' Minimums start at the largest Double and maximums at 0, so a side whose readings are
+        ' all 0 or below keeps its old Max text.
+        Dim mincoke As Double = Double.MaxValue
+        Dim minMc As Double = Double.MaxValue
+        Dim minrmp As Double = Double.MaxValue
         Dim total As Double = 0
         Dim totcoke As Decimal = 0
         Dim totMc As Decimal = 0
@@ -556,23 +562,22 @@ Public Class Form2
         Next
 
         ' Divides by every row, including rows whose Temp did not parse and so added nothing.
-        ' Example: 500, 510 and a blank give 1010 / 3. An empty list divides a Decimal by zero and
-        ' throws.
-        lblMcAvg.Text = totMc / listMachin.Items.Count
+        ' Example: 500, 510 and a blank give 1010 / 3. An empty list leaves its average as it was.
+        If listMachin.Items.Count > 0 Then lblMcAvg.Text = totMc / listMachin.Items.Count
 
         For t = 0 To Me.listCoke.Items.Count - 1
             If Decimal.TryParse(Me.listCoke.Items(t).SubItems(1).Text, btn) Then
                 totcoke += btn
             End If
         Next
-        lblCokeAvg.Text = totcoke / (Me.listCoke.Items.Count)
+        If listCoke.Items.Count > 0 Then lblCokeAvg.Text = totcoke / (Me.listCoke.Items.Count)
 
         For u = 0 To Me.listRamp.Items.Count - 1
             If Decimal.TryParse(Me.listRamp.Items(u).SubItems(1).Text, twe) Then
                 totrmp += twe
             End If
         Next
-        lblRampAvg.Text = totrmp / (Me.listRamp.Items.Count)
+        If listRamp.Items.Count > 0 Then lblRampAvg.Text = totrmp / (Me.listRamp.Items.Count)
 
         For i = 0 To McSide_Time_Array.Count - 1
             ' TimeValue keeps only the time of day, so readings from different dates fall on one
@@ -595,6 +600,9 @@ Public Class Form2
         mycurve1 = myPane.AddCurve("", zg1_list3, Color.Green, SymbolType.None)
 
         mycurve2 = myPane.AddCurve("", zg1_list2, Color.Red, SymbolType.None)
+        ' The points lie at the readings' clock times, outside the range Load fixed, so the axes
+        ' go back to their automatic range and the graph is drawn again.
+        zg1.RestoreScale(myPane)
     End Sub
     Dim mycurve1 As LineItem = Nothing
     Dim mycurve2 As LineItem = Nothing
