@@ -4,7 +4,7 @@
 #                                            starts a window; with --meter, the meter stand-in
 #                                            answers on /dev/ttyACM0 from that readings file (root)
 set -e
-cd "$(dirname "$0")"
+here=$(cd "$(dirname "$0")" && pwd)
 # A copy of Mono's config in which the modem-line call, which a pseudo-terminal refuses
 # (DtrEnable, RtsEnable), reports success.
 export MONO_CONFIG="${TMPDIR:-/tmp}/cokeoven-mono.config"
@@ -13,7 +13,7 @@ command=$1
 [ $# -gt 0 ] && shift
 case "$command" in
 test)
-    exec dotnet test CokeOven.slnx ;;
+    exec dotnet test "$here/CokeOven.slnx" ;;
 start)
     form= readings=
     while [ $# -gt 0 ]; do
@@ -23,14 +23,14 @@ start)
         esac
         shift
     done
-    dotnet build CokeOven.slnx -nologo -v q
+    dotnet build "$here/CokeOven.slnx" -nologo -v q
     if [ -n "$readings" ]; then
-        socat PTY,link=/dev/ttyACM0,raw,echo=0 EXEC:"mono stubs/Meter/bin/Debug/net48/Meter.exe $readings" &
+        socat PTY,link=/dev/ttyACM0,raw,echo=0 EXEC:"mono $here/stubs/Meter/bin/Debug/net48/Meter.exe $readings" &
         meter=$!
         trap 'kill $meter' EXIT
         while [ ! -e /dev/ttyACM0 ]; do sleep 0.1; done
     fi
-    mono src/bin/Debug/net48/CokeOven.exe $form ;;
+    mono "$here/src/bin/Debug/net48/CokeOven.exe" $form ;;
 *)
     sed -n '2,5s/^# //p' "$0"; exit 2 ;;
 esac

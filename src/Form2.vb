@@ -64,7 +64,8 @@ Public Class Form2
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Size = New Point(2400, 700)
+        ' Only the width is widened: a height of 700 cut off the sequence panel with its Ok button.
+        Me.Width = 2400
         Me.Location = New Point(0, 0)
         list.Clear()
         dt.Columns.Add("Sr.No.", System.Type.GetType("System.String"))
