@@ -99,7 +99,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
             If Not ReplyIsValid(strRecdValue) OrElse Mid(strRecdValue, 4, 2) <> "RD" Then Return False
             ' Values start at position start, INCRT hex digits each. The model name (segment 14)
             ' is text up to ETX, and the version (segment 19) stays as its digits.
-            For i As Integer = 0 To HexToNo(Mid(items, 1, 1)) * 16 + HexToNo(Mid(items, 2, 1)) - 1
+            For i As Integer = 0 To CInt(ConvertHexadecimalToDecimal(items)) - 1
                 If Mid(cmd, 1, 2) = "0E" Then
                     Data_Array.Add(Mid(strRecdValue, start, InStr(strRecdValue, Chr(3)) - start))
                 ElseIf Mid(cmd, 1, 2) = "13" Then
@@ -125,7 +125,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
     ''' </summary>
     Public Function Read_Segment_rev11(ByVal cmd As String, ByVal n As Integer, ByVal strBaud As Integer, ByVal strAdd As String, ByVal ComPort As System.IO.Ports.SerialPort) As String
         Read_Segment_rev1(cmd & Hex(n).PadLeft(2, "0"c), "06", strBaud, strAdd, ComPort)
-        Return strRecdValue
+        Return If(Flag_PortErr_PyrometerErrCode, "", strRecdValue)
     End Function
     ''' <summary>
     ''' Lists the stored events of list1 in ListView1 and keeps each as "S/No,Date,Time,Temperature"

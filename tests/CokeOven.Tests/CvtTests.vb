@@ -33,23 +33,17 @@ Public Class CvtTests
         Return Ui.Answering(Sub() choice.PerformClick())
     End Function
 
-    Private Shared Function Window(ByVal meter As Pty) As Coke_Oven.frmCokeOven
-        Dim meterWindow As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
-        Ui.ConnectAndGetData(meterWindow, meter.Port)
-        Return meterWindow
-    End Function
-
     <Fact>
     Public Sub ASingleBatteryTableIsExportedAsShown()
-        Using meter As Pty = Pty.Meter(Pty.Readings(57)), meterWindow As Coke_Oven.frmCokeOven = Window(meter)
+        Using meter As Pty = Pty.Meter(Pty.Readings(57)), meterWindow As Coke_Oven.frmCokeOven = Ui.MeterWindow(meter.Port)
             Click(meterWindow.rdBtnSingleBattery)
             Click(meterWindow.rdBtn1Cycle)
             Click(meterWindow.rdBtnA)
             Click(meterWindow.rdMethod1)
             Assert.Equal("CVT_Battery #A", meterWindow.XpPanelListView2.Caption)
-            Assert.Equal({"101", "", "1000"}, meterWindow.ListView2.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
-            Assert.Equal({"163", "", "1028"}, meterWindow.ListView2.Items(56).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
-            Assert.Equal({"AVERAGE", "1042", "1014"}, meterWindow.ListView2.Items(57).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
+            Assert.Equal({"101", "", "1000"}, Ui.Cells(meterWindow.ListView2.Items(0)))
+            Assert.Equal({"163", "", "1028"}, Ui.Cells(meterWindow.ListView2.Items(56)))
+            Assert.Equal({"AVERAGE", "1042", "1014"}, Ui.Cells(meterWindow.ListView2.Items(57)))
             Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
             Assert.Equal({"Data Exported In Excel File"}, Ui.Answering(Sub() meterWindow.Button6.PerformClick(), file))
             Dim lines() As String = IO.File.ReadAllLines(file)
@@ -64,32 +58,32 @@ Public Class CvtTests
 
     <Fact>
     Public Sub ADoubleBatteryTableShowsBothBatteriesAndTheirCombination()
-        Using meter As Pty = Pty.Meter(Pty.Readings(228)), meterWindow As Coke_Oven.frmCokeOven = Window(meter)
+        Using meter As Pty = Pty.Meter(Pty.Readings(228)), meterWindow As Coke_Oven.frmCokeOven = Ui.MeterWindow(meter.Port)
             Click(meterWindow.rdBtndblBattery)
             Click(meterWindow.rdBtn2Cycle)
             Click(meterWindow.rdBtnCtoD)
             Click(meterWindow.rdBtnMethod2DobBattery)
             Assert.Equal("CVT  Battery #C", meterWindow.XpPanelListView3.Caption)
             Assert.Equal("CVT  Battery #D", meterWindow.XpPanelListView4.Caption)
-            Assert.Equal({"301", "1056", "1114"}, meterWindow.ListView3.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
-            Assert.Equal({"401", "1085", "1199"}, meterWindow.ListView4.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
+            Assert.Equal({"301", "1056", "1114"}, Ui.Cells(meterWindow.ListView3.Items(0)))
+            Assert.Equal({"401", "1085", "1199"}, Ui.Cells(meterWindow.ListView4.Items(0)))
             Assert.Equal(58, meterWindow.ListView5.Items.Count)
             For row As Integer = 0 To 57
-                Dim left = meterWindow.ListView3.Items(row).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text)
-                Dim right = meterWindow.ListView4.Items(row).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text)
-                Assert.Equal(left.Concat({""}).Concat(right), meterWindow.ListView5.Items(row).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
+                Dim left = Ui.Cells(meterWindow.ListView3.Items(row))
+                Dim right = Ui.Cells(meterWindow.ListView4.Items(row))
+                Assert.Equal(left.Concat({""}).Concat(right), Ui.Cells(meterWindow.ListView5.Items(row)))
             Next
         End Using
     End Sub
 
     <Fact>
     Public Sub TooFewReadingsShowTheCodesMessage()
-        Using meter As Pty = Pty.Meter(Pty.Readings(57)), meterWindow As Coke_Oven.frmCokeOven = Window(meter)
+        Using meter As Pty = Pty.Meter(Pty.Readings(57)), meterWindow As Coke_Oven.frmCokeOven = Ui.MeterWindow(meter.Port)
             Click(meterWindow.rdBtnSingleBattery)
             Click(meterWindow.rdBtn2Cycle)
             Click(meterWindow.rdBtnB)
             Assert.Equal({"The Number of Data Single Battery for Two Cycles must be 114 "}, Click(meterWindow.rdMethod4))
-            Assert.Equal({"AVERAGE", "0", "0"}, meterWindow.ListView2.Items(57).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))
+            Assert.Equal({"AVERAGE", "0", "0"}, Ui.Cells(meterWindow.ListView2.Items(57)))
             Click(meterWindow.rdBtndblBattery)
             Click(meterWindow.rdBtn1Cycle)
             Click(meterWindow.rdBtnBtoA)
@@ -109,7 +103,7 @@ Public Class CvtTests
             {"rdBtnMethod2DobBattery 1", "56,,,0 / 85,,,84"}, {"rdBtnMethod2DobBattery 2", "56,114,170,0 / 85,199,200,84"},
             {"rdBtnMethod3DobBattery 1", ",57,113, / ,28,29,"}, {"rdBtnMethod3DobBattery 2", "227,57,113,171 / 142,28,29,141"},
             {"rdBtnMethod4DobBattery 1", "113,,,57 / 28,,,27"}, {"rdBtnMethod4DobBattery 2", "113,171,227,57 / 28,142,143,27"}}
-        Using meter As Pty = Pty.Meter(Pty.Readings(228)), meterWindow As Coke_Oven.frmCokeOven = Window(meter)
+        Using meter As Pty = Pty.Meter(Pty.Readings(228)), meterWindow As Coke_Oven.frmCokeOven = Ui.MeterWindow(meter.Port)
             Dim cycles() As RadioButton = {meterWindow.rdBtn1Cycle, meterWindow.rdBtn2Cycle}
             For Each method In singleRows
                 Dim name() As String = method.Key.Split(" "c)

@@ -1,7 +1,7 @@
 Public Class Form2Tests
 
     Private Shared Function Texts(ByVal row As ListViewItem) As String
-        Return String.Join("|", row.SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(4).Select(Function(c) c.Text))
+        Return String.Join("|", Ui.Cells(row).Take(4))
     End Function
 
     Private Shared Function Find(Of T As Control)(ByVal window As Form, ByVal name As String) As T

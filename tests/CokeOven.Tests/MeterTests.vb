@@ -1,9 +1,5 @@
 Public Class MeterTests
 
-    Private Shared Function Cells(ByVal list As ListView) As List(Of String)
-        Return list.Items.Cast(Of ListViewItem).Select(Function(row) String.Join("|", row.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text))).ToList()
-    End Function
-
     <Fact>
     Public Sub ConnectAndGetDataListsTheReadingsAndShowsTheSettings()
         Using meter As Pty = Pty.Meter({"15/12/2026,08:05,1105", "15/12/2026,08:07,1098.4", "16/12/2026,23:59,987"}),
@@ -11,7 +7,7 @@ Public Class MeterTests
             Dim messages As List(Of String) = Ui.ConnectAndGetData(window, meter.Port)
             Assert.Equal({"Device Connected Successfully"}, messages)
             Assert.True(window.ListView1.Visible)
-            Assert.Equal({"1|15/12/2026|08:05|1105", "2|15/12/2026|08:07|1098", "3|16/12/2026|23:59|987"}, Cells(window.ListView1))
+            Assert.Equal({"1|15/12/2026|08:05|1105", "2|15/12/2026|08:07|1098", "3|16/12/2026|23:59|987"}, window.ListView1.Items.Cast(Of ListViewItem).Select(Function(row) String.Join("|", Ui.Cells(row))))
             Assert.Equal("AST MT500", window.txt_modelno.Text)
             Assert.Equal("01.02", window.txt_SWVer.Text)
             Assert.Equal("°C", window.cmbUnit.Text)
@@ -27,8 +23,7 @@ Public Class MeterTests
     <InlineData("while read -r -d '' frame; do printf '\00201RD0005\00300\000'; done")>
     Public Sub AMeterThatDoesNotAnswerOrAnswersWithABadChecksumIsOff(ByVal script As String)
         Using other As Pty = Pty.Shell(script),
-              window As Coke_Oven.frmCokeOven = CType(Ui.Open(), Coke_Oven.frmCokeOven)
-            Ui.ConnectAndGetData(window, other.Port)
+              window As Coke_Oven.frmCokeOven = Ui.MeterWindow(other.Port)
             Assert.Equal(" Device is Off", window.ToolStripStatusLabel1.Text)
             Assert.Empty(window.ListView1.Items)
             Assert.Equal("", window.txt_modelno.Text)

@@ -70,6 +70,17 @@ Public Module Ui
         Return window
     End Function
 
+    ''' <summary>A new meter window that has connected on port and got the meter's data.</summary>
+    Public Function MeterWindow(ByVal port As String) As Coke_Oven.frmCokeOven
+        Dim window As Coke_Oven.frmCokeOven = CType(Open(), Coke_Oven.frmCokeOven)
+        ConnectAndGetData(window, port)
+        Return window
+    End Function
+
+    Public Function Cells(ByVal row As ListViewItem) As String()
+        Return row.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(c) c.Text).ToArray()
+    End Function
+
     ''' <summary>Connect on port, then Get Data; returns the messages shown.</summary>
     Public Function ConnectAndGetData(ByVal window As Coke_Oven.frmCokeOven, ByVal port As String) As List(Of String)
         window.cmbPortNames.SelectedItem = port
