@@ -57,7 +57,7 @@ Public Class CvtTests
     End Sub
 
     <Fact>
-    Public Sub ADoubleBatteryTableShowsBothBatteriesAndTheirCombination()
+    Public Sub ADoubleBatteryTableShowsBothBatteriesAndTheirCombinationAndIsExported()
         Using meter As Pty = Pty.Meter(Pty.Readings(228)), meterWindow As Coke_Oven.frmCokeOven = Ui.MeterWindow(meter.Port)
             Click(meterWindow.rdBtndblBattery)
             Click(meterWindow.rdBtn2Cycle)
@@ -73,6 +73,13 @@ Public Class CvtTests
                 Dim right = Ui.Cells(meterWindow.ListView4.Items(row))
                 Assert.Equal(left.Concat({""}).Concat(right), Ui.Cells(meterWindow.ListView5.Items(row)))
             Next
+            Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+            Assert.Equal({"Data Exported In Excel File"}, Ui.Answering(Sub() meterWindow.Button6.PerformClick(), file))
+            Dim lines() As String = IO.File.ReadAllLines(file)
+            Assert.Equal(60, lines.Length)
+            Assert.Equal("                   CVT For Battery #C                                                   CVT For Battery #D", lines(0))
+            Assert.Equal(String.Join(vbTab, {"HW NO", "P/S", "C/S", ".", "HW- NO ", "P/ S", "C/ S", ""}), lines(1))
+            Assert.Equal(String.Join(vbTab, Ui.Cells(meterWindow.ListView5.Items(0)).Concat({""})), lines(2))
         End Using
     End Sub
 
