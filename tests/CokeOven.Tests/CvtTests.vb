@@ -28,6 +28,13 @@ Public Class CvtTests
         Return filled
     End Function
 
+    ''' <summary>Export to Excel, saved under a new name; returns the file's lines.</summary>
+    Private Shared Function Export(ByVal meterWindow As Coke_Oven.frmCokeOven) As String()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
+        Assert.Equal({"Data Exported In Excel File"}, Ui.Answering(Sub() meterWindow.Button6.PerformClick(), file))
+        Return IO.File.ReadAllLines(file)
+    End Function
+
     Private Shared Function Click(ByVal choice As RadioButton) As List(Of String)
         Assert.True(choice.Enabled AndAlso choice.Visible, choice.Name & " cannot be chosen")
         Return Ui.Answering(Sub() choice.PerformClick())
@@ -44,9 +51,7 @@ Public Class CvtTests
             Assert.Equal({"101", "", "1000"}, Ui.Cells(meterWindow.ListView2.Items(0)))
             Assert.Equal({"163", "", "1028"}, Ui.Cells(meterWindow.ListView2.Items(56)))
             Assert.Equal({"AVERAGE", "1042", "1014"}, Ui.Cells(meterWindow.ListView2.Items(57)))
-            Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
-            Assert.Equal({"Data Exported In Excel File"}, Ui.Answering(Sub() meterWindow.Button6.PerformClick(), file))
-            Dim lines() As String = IO.File.ReadAllLines(file)
+            Dim lines() As String = Export(meterWindow)
             Assert.Equal(60, lines.Length)
             Assert.Equal("             CVT For Battery #A", lines(0))
             Assert.Equal("HW NO" & vbTab & "P/S" & vbTab & "C/S" & vbTab, lines(1))
@@ -73,9 +78,7 @@ Public Class CvtTests
                 Dim right = Ui.Cells(meterWindow.ListView4.Items(row))
                 Assert.Equal(left.Concat({""}).Concat(right), Ui.Cells(meterWindow.ListView5.Items(row)))
             Next
-            Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xls")
-            Assert.Equal({"Data Exported In Excel File"}, Ui.Answering(Sub() meterWindow.Button6.PerformClick(), file))
-            Dim lines() As String = IO.File.ReadAllLines(file)
+            Dim lines() As String = Export(meterWindow)
             Assert.Equal(60, lines.Length)
             Assert.Equal("                   CVT For Battery #C                                                   CVT For Battery #D", lines(0))
             Assert.Equal(String.Join(vbTab, {"HW NO", "P/S", "C/S", ".", "HW- NO ", "P/ S", "C/ S", ""}), lines(1))
