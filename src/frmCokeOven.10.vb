@@ -474,14 +474,18 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
     End Sub
 
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        ' The message and list clearing run whatever the write result was.
+        ' The lists are cleared and the message shown only when the meter acknowledged the write.
         Write_Segment_ForClearMem()
-        ListView1.Items.Clear()
-        ListView2.Items.Clear()
-        ListView3.Items.Clear()
-        ListView4.Items.Clear()
-        ListView5.Items.Clear()
-        MsgBox("Pyrometer Memory Cleared")
+        If WriteSucessful Then
+            ListView1.Items.Clear()
+            ListView2.Items.Clear()
+            ListView3.Items.Clear()
+            ListView4.Items.Clear()
+            ListView5.Items.Clear()
+            MsgBox("Pyrometer Memory Cleared")
+        Else
+            MsgBox("Pyrometer Memory Not Cleared")
+        End If
     End Sub
 
     Private Sub btnConnectNew_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnectNew.Click
@@ -518,17 +522,19 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
             End If
 
         Catch ex As TimeoutException
-            Debug.Print(ex.Message)
+            MsgBox(ex.Message)
         Catch ex As InvalidOperationException
-            Debug.Print(ex.Message)
+            MsgBox(ex.Message)
         Catch ex As System.IO.IOException
-            Debug.Print(ex.Message)
+            MsgBox(ex.Message)
         Catch ex As Exception
-            Debug.Print(ex.Message)
+            MsgBox(ex.Message)
         End Try
-        ' The panels switch even when opening the port failed.
-        Panel7.Visible = False
-        TableLayoutPanel13.Visible = True
+        ' The panels switch only once the port is open, so a failed connect can be tried again.
+        If spMeter.IsOpen Then
+            Panel7.Visible = False
+            TableLayoutPanel13.Visible = True
+        End If
     End Sub
 
     Private Sub TableLayoutPanel13_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TableLayoutPanel13.Paint

@@ -86,10 +86,11 @@ Partial Public Class frmCokeOven
                 If spMeter.IsOpen Then
 
 
-                    ' The port is accepted only when the first value returned for the event count
+                    ' The port is accepted only when the value this port returns for the event count
                     ' is numeric. Any other port is closed on the next pass.
                     Read_Segment_rev1(cmd_ReadSegment30, "01", 19200, DeviceAdd, spMeter) 'for reading data from meter first read no. of events
                     If Data_Array.Count > 0 Then
+                        NoOfEvents_Array.Clear()
                         NoOfEvents_Array.Add(Data_Array(0))
                         Thread.Sleep(10)
                         If IsNumeric(NoOfEvents_Array(0)) Then
@@ -100,6 +101,7 @@ Partial Public Class frmCokeOven
 
             Catch ex As System.IO.IOException
             Catch exTimeout As TimeoutException
+            Catch exAccess As UnauthorizedAccessException
             End Try
 
         Next
@@ -182,6 +184,7 @@ Partial Public Class frmCokeOven
 
             Read_Segment_rev1(cmd_ReadSegment30, "01", 19200, DeviceAdd, spMeter) ''new code AS PER MT500 MANUAL
             If Data_Array.Count > 0 Then
+                NoOfEvents_Array.Clear()
                 NoOfEvents_Array.Add(Data_Array(0))
                 Thread.Sleep(10)
                 mCncnt = NoOfEvents_Array(0)
@@ -194,7 +197,7 @@ Partial Public Class frmCokeOven
                 listx = New ArrayList
                 listx2 = New ArrayList
                 ' Each stored event is fetched by its index, from 0 up to the event count reported
-                ' by the first read.
+                ' by the read above.
                 For cnt As Integer = 0 To CInt(NoOfEvents_Array(0)) - 1
 
                     strArr = Read_Segment_rev11(cmd_ReadSegment31, cnt, 19200, DeviceAdd, spMeter)
@@ -205,9 +208,10 @@ Partial Public Class frmCokeOven
                     ' the text is drawn. The percentage therefore shows records finished before
                     ' this one. For example, the 6th of 20 records shows 25.
                     Dim per As Integer = Math.Truncate(ProgressBar1.Value / ProgressBar1.Maximum * 100)
-                    Dim gr As Graphics = ProgressBar1.CreateGraphics
-                    gr.DrawString(CStr(per.ToString & "%"), New Font("Arial", CSng(8.25), FontStyle.Regular), Brushes.Black,
-                                  New PointF(CSng(ProgressBar1.Width / 2 - 10), CSng(ProgressBar1.Height / 2 - 7)))
+                    Using gr As Graphics = ProgressBar1.CreateGraphics, font As New Font("Arial", CSng(8.25), FontStyle.Regular)
+                        gr.DrawString(CStr(per.ToString & "%"), font, Brushes.Black,
+                                      New PointF(CSng(ProgressBar1.Width / 2 - 10), CSng(ProgressBar1.Height / 2 - 7)))
+                    End Using
                     ProgressBar1.Value = cnt + 1
 
 

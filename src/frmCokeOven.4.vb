@@ -39,6 +39,7 @@ Partial Public Class frmCokeOven
         Panel6.Location = New Point(10, 370)
         Panel3.Enabled = False
         Panel4.Enabled = False
+        Panel6.Enabled = False
         rdBtn1Cycle.Checked = False
         rdBtn2Cycle.Checked = False
         rdBtnA.Checked = False

@@ -411,6 +411,7 @@ Partial Public Class frmCokeOven
             ctl.Text = text
         ElseIf ctl.Name = "txt_deviceName" Then
             ctl.Text = text
+            ctl.Enabled = False
         ElseIf ctl.Name = "txt_WD" Then
             ctl.Text = text
         ElseIf ctl.Name = "txt_manuf_wrk_dist" Then

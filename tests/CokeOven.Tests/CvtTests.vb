@@ -83,6 +83,15 @@ Public Class CvtTests
             Assert.Equal("                   CVT For Battery #C                                                   CVT For Battery #D", lines(0))
             Assert.Equal(String.Join(vbTab, {"HW NO", "P/S", "C/S", ".", "HW- NO ", "P/ S", "C/ S", ""}), lines(1))
             Assert.Equal(String.Join(vbTab, Ui.Cells(meterWindow.ListView5.Items(0)).Concat({""})), lines(2))
+            ' Back in this layout, a method waits for its battery pair again.
+            Click(meterWindow.rdBtnSingleBattery)
+            Click(meterWindow.rdBtndblBattery)
+            Click(meterWindow.rdBtn1Cycle)
+            Assert.False(meterWindow.rdBtnMethod1DobBattery.Enabled)
+            Click(meterWindow.rdBtnAtoB)
+            Click(meterWindow.rdBtnMethod1DobBattery)
+            Assert.Equal(58, meterWindow.ListView3.Items.Count)
+            Assert.Equal({"101", "", "1000"}, Ui.Cells(meterWindow.ListView3.Items(0)))
         End Using
     End Sub
 

@@ -55,4 +55,15 @@ Public Class SettingsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ClearingAMeterThatIsGoneKeepsTheReadings()
+        Dim meter As Pty = Pty.Meter(Pty.Readings(3))
+        Using window As Coke_Oven.frmCokeOven = Ui.MeterWindow(meter.Port)
+            meter.Dispose()
+            window.TabControl1.SelectedIndex = 1
+            Assert.Equal({"Pyrometer Memory Not Cleared"}, Ui.Answering(Sub() window.Button7.PerformClick()))
+            Assert.Equal(3, window.ListView1.Items.Count)
+        End Using
+    End Sub
+
 End Class
