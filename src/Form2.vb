@@ -77,9 +77,8 @@ Public Class Form2
         ListView1.RightToLeft = Windows.Forms.RightToLeft.No
         ListView1.View = View.Details
         getContData = True
-        ' Fills 61 rows, 0 to 60, before any polling. Polling starts at the row count, so the
-        ' meter is asked from index 61 upward unless its count is below 61. Button1 picks rows by
-        ' their position in this list.
+        ' Fills 61 rows, 0 to 60, before any polling. Polling replaces them with the meter's
+        ' readings once it reports any. Button1 picks rows by their position in this list.
         For i = 0 To 60
             ListView1.Items.Add(i)
             Debug.Print(i)
@@ -147,8 +146,8 @@ Public Class Form2
         ' Both steps count in hours, per the units set above.
         myPane.XAxis.Scale.MajorStep = 24
         myPane.XAxis.Scale.MinorStep = 4
-        ' "hh" is the 12-hour clock with no AM/PM, so 01:00 and 13:00 get the same label.
-        myPane.XAxis.Scale.Format = "hh:mm:ss"
+        ' "HH" is the 24-hour clock, so 01:00 and 13:00 get different labels.
+        myPane.XAxis.Scale.Format = "HH:mm:ss"
         myPane.XAxis.Scale.FontSpec.Size = 7.5
         myPane.YAxis.Scale.FontSpec.Size = 8
         myPane.LineType = LineType.Normal
@@ -212,12 +211,14 @@ Public Class Form2
                     Debug.Print(FlagError)
                     Dim a As Object = spMeter.ReadLine
                     ' The reply is converted to Integer late-bound. A non-numeric reply throws
-                    ' InvalidCastException, which is not caught here.
+                    ' InvalidCastException, and the scan goes on with the next port.
                     count = a
                     Exit Sub
                 End If
             Catch ex1 As IO.IOException
             Catch ex2 As TimeoutException
+            Catch ex3 As UnauthorizedAccessException
+            Catch ex4 As InvalidCastException
             End Try
         Next
     End Sub
@@ -301,12 +302,13 @@ Public Class Form2
                 Dim zs1 As String = Chr(&H2) & "COUNT" & Chr(&H3) & "8C"
                 spMeter.WriteLine(zs1)
                 Dim testTemp As Object = spMeter.ReadLine
-                ' When the meter reports fewer readings than the rows shown, the list and the view
-                ' are emptied first. x below is then 0 and every reading is fetched again. A count
-                ' of zero never clears.
-                If (testTemp > 0) And (testTemp < ListView1.Items.Count) Then
+                ' When the meter reports fewer readings than the rows shown, or the rows shown are
+                ' Load's placeholders and not its readings, the list and the view are emptied
+                ' first. x below is then 0 and every reading is fetched again. A count of zero
+                ' never clears.
+                If (testTemp > 0) And ((testTemp < ListView1.Items.Count) Or (list.Count < ListView1.Items.Count)) Then
                     list.Clear()
-                    ListView1.Items.Clear()
+                    ListView1.Invoke(Sub() ListView1.Items.Clear())
                 End If
 
                 If Not testTemp = "" Then
@@ -350,24 +352,25 @@ Public Class Form2
                         testTemp = spMeter.ReadLine
                         list.Add(testTemp)
                         testTemp = ""
-                        ' This runs on bw1's thread and writes to ListView1, so the cross-thread
-                        ' check is turned off first.
+                        ' This runs on bw1's thread: the row is built here and added to ListView1
+                        ' on the form's thread (Invoke), so it never races the form's own use.
                         Control.CheckForIllegalCrossThreadCalls = False
                         Dim abc As Integer = list.Count - 1
                         ' S/No is 1-based, while the memory index sent is 0-based.
-                        ListView1.Items.Add(ind + 1)
+                        Dim row As New ListViewItem(CStr(ind + 1))
                         ' Replies of 20 characters or fewer leave a row holding only its number.
                         ' Longer ones are split on single spaces, and fields 2, 4, 6 and 8 become
                         ' subitems. The fourth of these lands past the last column and is not
-                        ' shown.
+                        ' shown. A reply with fewer fields adds no row, and the next pass asks again.
                         If list(abc).ToString.Length > 20 Then
                             s = Split(list(abc), " ")
                             Debug.Print(ind)
-                            ListView1.Items(ind).SubItems.Add(s(2)) 'Temp Added
-                            ListView1.Items(ind).SubItems.Add(s(4)) ' Date Added
-                            ListView1.Items(ind).SubItems.Add(s(6)) ' Time Added
-                            ListView1.Items(ind).SubItems.Add(s(8))
+                            row.SubItems.Add(s(2)) 'Temp Added
+                            row.SubItems.Add(s(4)) ' Date Added
+                            row.SubItems.Add(s(6)) ' Time Added
+                            row.SubItems.Add(s(8))
                         End If
+                        ListView1.Invoke(Sub() ListView1.Items.Add(row))
                         ' Reset so each command's checksum covers only its own characters.
                         sum = 0
                     Next ind
@@ -377,6 +380,11 @@ Public Class Form2
             Catch ex2 As TimeoutException
             Catch ex3 As System.InvalidCastException
             Catch ex4 As System.Data.ConstraintException
+            Catch ex5 As IO.IOException
+                ' A failed or closed port ends the pass, and the next one tries again a second later.
+                Thread.Sleep(1000)
+            Catch ex6 As InvalidOperationException
+                Thread.Sleep(1000)
             End Try
         End If
     End Sub
@@ -431,10 +439,22 @@ Public Class Form2
         listMachin.Items.Clear()
         listCoke.Items.Clear()
         listRamp.Items.Clear()
+        ' Rows are copied through SelectedItems below, so no earlier selection may stay; and each
+        ' click's values and curves replace those of the click before.
+        ListView1.SelectedItems.Clear()
+        McSide_Temp_Array.Clear()
+        McSide_Time_Array.Clear()
+        CokeSide_Temp_Array.Clear()
+        CokeSide_Time_Array.Clear()
+        RampSide_Temp_Array.Clear()
+        RampSide_Time_Array.Clear()
+        zg1_list1.Clear()
+        zg1_list2.Clear()
+        zg1_list3.Clear()
+        myPane.CurveList.Clear()
         For i As Integer = 0 To parts.Length - 1
             If parts(i).Contains("M-") Then
-                ' The row is copied through SelectedItems, so any row the user has already
-                ' selected in ListView1 is copied along with it.
+                ' The row is copied through SelectedItems, which holds it alone.
                 Me.ListView1.Items.Item(i).Selected = True
                 For Each item As ListViewItem In Me.ListView1.SelectedItems
                     Dim itm As New ListViewItem()
@@ -449,9 +469,8 @@ Public Class Form2
         With Me.listMachin
             For i As Integer = 0 To Me.listMachin.Items.Count - 1
                 If IsNumeric(Me.listMachin.Items(i).SubItems(1).Text) Then
-                    ' These arrays and the point lists are form fields that are never emptied
-                    ' here. Each click appends to the values of earlier clicks, and AddCurve adds
-                    ' another set of curves.
+                    ' These arrays and the point lists are form fields, emptied at the start of
+                    ' each click.
                     McSide_Temp_Array.Add(Me.listMachin.Items(i).SubItems(1).Text)
                     McSide_Time_Array.Add(Me.listMachin.Items(i).SubItems(3).Text)
                     ' SubItems(1) is the Temp text and SubItems(3) the Time text. The comparison

@@ -51,11 +51,25 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub Form2ListsAllReadingsOfAMeterThatHoldsMoreThanItsPlaceholders()
+        Using meter As Pty = Pty.Meter(Pty.Readings(62)), form1 As Form = Ui.Open("Form1")
+            WithForm2(form1, 62,
+                Sub(window)
+                    Dim rows As ListView.ListViewItemCollection = Find(Of ListView)(window, "ListView1").Items
+                    Assert.Equal("1|1000|15/12/2026|08:00", Texts(rows(0)))
+                    Assert.Equal("62|1061|15/12/2026|09:01", Texts(rows(61)))
+                End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Form2SplitsTheReadingsBySequenceWithEachSidesStatistics()
         File.WriteAllText("c:\temp\sequence1.txt", " C-1 , M-2 , R-3 , C-4 , M-5 , R-6 , C-7 ,")
         Using meter As Pty = Pty.Meter(Pty.Readings(7)), form1 As Form = Ui.Open("Form1")
             WithForm2(form1, 7,
                 Sub(window)
+                    ' A row that the user selected is not copied along.
+                    Find(Of ListView)(window, "ListView1").Items(2).Selected = True
                     SplitBySequence1(window)
                     Assert.Equal({"1|1000|15/12/2026|08:00", "4|1003|15/12/2026|08:03", "7|1006|15/12/2026|08:06"}, Find(Of ListView)(window, "listCoke").Items.Cast(Of ListViewItem).Select(AddressOf Texts))
                     Assert.Equal({"2", "5"}, Find(Of ListView)(window, "listMachin").Items.Cast(Of ListViewItem).Select(Function(row) row.Text))
@@ -78,6 +92,8 @@ Public Class Form2Tests
                 End Sub)
             WithForm2(form1, 3,
                 Sub(window)
+                    ' A second Ok replaces the first one's points and curves.
+                    SplitBySequence1(window)
                     SplitBySequence1(window)
                     Assert.Equal({"1", "2"}, Find(Of ListView)(window, "listCoke").Items.Cast(Of ListViewItem).Select(Function(row) row.Text))
                     Assert.Equal({"1001", "1000", "1000.5"}, Labels(window, "lblCokeMax", "lblCokeMin", "lblCokeAvg"))
