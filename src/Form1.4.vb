@@ -25,7 +25,7 @@ Partial Public Class Form1
                 Dim xy As String
                 xy = lblDefSeq.Text
 
-                ' If this write or the read below throws, the empty Catch shows nothing and the
+                ' If this write or the read below throws, the Catch shows its message and the
                 ' label and list keep their contents.
                 File.WriteAllText(url, xy)
                 seq = ""
@@ -48,7 +48,7 @@ Partial Public Class Form1
                 list.Clear()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region

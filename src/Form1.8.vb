@@ -145,7 +145,7 @@ Partial Public Class Form1
         Dim line1 As String
         Try
             ' Only the first line of the file is shown. A missing file or folder throws here and
-            ' the Catch discards the exception, so the textbox keeps whatever text it had.
+            ' the Catch shows its message, so the textbox keeps whatever text it had.
             Using sr As StreamReader = New StreamReader("c:\temp\sequence1.txt")
 
                 line1 = sr.ReadLine()
@@ -186,7 +186,7 @@ Partial Public Class Form1
             lblDefSeq.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class Form1
                 txtseq2.Text = "No Previously saved Sequence 2"
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -217,7 +217,7 @@ Partial Public Class Form1
                 txtseq3.Text = "N0 Previously saved Sequence 3"
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -232,7 +232,7 @@ Partial Public Class Form1
                 txtseq4.Text = "No Previously saved Sequence 4"
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -248,7 +248,7 @@ Partial Public Class Form1
                 txtseq5.Text = "No Previously saved Sequence 5"
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -262,7 +262,7 @@ Partial Public Class Form1
             txtseq2.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -276,7 +276,7 @@ Partial Public Class Form1
 
             txtseq3.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -288,7 +288,7 @@ Partial Public Class Form1
             End If
             txtseq4.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -300,7 +300,7 @@ Partial Public Class Form1
             End If
             txtseq5.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -313,7 +313,8 @@ Partial Public Class Form1
             str = Me.lblDefSeq.Text
             ' WriteAllText creates or overwrites the file with the label text, so what is saved is
             ' the displayed token string, not the list. If c:\temp does not exist it throws, the
-            ' steps below are skipped, and the list and label stay as they were.
+            ' steps below are skipped, the Catch shows why, and the list and label stay as they
+            ' were.
             System.IO.File.WriteAllText(path, str)
             seq = ""
             ' The file is read back so the slot textbox shows exactly what was written, first line
@@ -329,7 +330,7 @@ Partial Public Class Form1
             list.Clear()
             lblDefSeq.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -350,7 +351,7 @@ Partial Public Class Form1
             lblDefSeq.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -371,7 +372,7 @@ Partial Public Class Form1
             list.Clear()
             lblDefSeq.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -392,7 +393,7 @@ Partial Public Class Form1
             lblDefSeq.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -412,7 +413,7 @@ Partial Public Class Form1
             list.Clear()
             lblDefSeq.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -432,7 +433,7 @@ Partial Public Class Form1
             list.Clear()
             lblDefSeq.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -452,7 +453,7 @@ Partial Public Class Form1
             list.Clear()
             lblDefSeq.Text = ""
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -473,7 +474,7 @@ Partial Public Class Form1
             lblDefSeq.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -494,7 +495,7 @@ Partial Public Class Form1
             lblDefSeq.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -509,7 +510,7 @@ Partial Public Class Form1
                 txtseq6.Font = New Font("Verdana", 12)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -525,7 +526,7 @@ Partial Public Class Form1
                 txtseq7.Font = New Font("Verdana", 12)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -541,7 +542,7 @@ Partial Public Class Form1
                 txtseq8.Font = New Font("Verdana", 12)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -557,7 +558,7 @@ Partial Public Class Form1
                 txtseq9.Font = New Font("Verdana", 12)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 

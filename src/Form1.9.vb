@@ -10,8 +10,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub btnLoad10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoad10.Click
         Try
-            ' A missing file or unreadable path raises here and ends in the empty Catch, leaving
-            ' txtseq10 as it was.
+            ' A missing file or unreadable path raises here and ends in the Catch, which shows
+            ' its message and leaves txtseq10 as it was.
             Using sr As StreamReader = New StreamReader("c:\temp\sequence10.txt")
                 ' ReadLine returns Nothing for a zero-length file, which is the state the clear
                 ' handlers leave a file in.
@@ -30,7 +30,7 @@ Partial Public Class Form1
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -48,8 +48,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Same truncation as btnClear6, but any exception is caught and dropped, so a failed clear
-    ''' gives the operator no sign.
+    ''' Same truncation as btnClear6, but any exception is caught and its message shown.
     ''' </summary>
     Private Sub btnClear7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClear7.Click
         Try
@@ -58,7 +57,7 @@ Partial Public Class Form1
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -72,7 +71,7 @@ Partial Public Class Form1
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -86,7 +85,7 @@ Partial Public Class Form1
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -100,7 +99,7 @@ Partial Public Class Form1
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
