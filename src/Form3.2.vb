@@ -275,7 +275,7 @@ Partial Public Class Form3
         Try
             Dim line As String
             ' Only the first line of the file is read. If the file or folder is missing, the
-            ' exception is swallowed and the box keeps its old text.
+            ' exception's message is shown and the box keeps its old text.
             Using reader1 As New IO.StreamReader("c:\temp\sequence1.txt")
                 line = reader1.ReadLine()
             End Using
@@ -290,6 +290,7 @@ Partial Public Class Form3
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -310,7 +311,7 @@ Partial Public Class Form3
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -332,6 +333,7 @@ Partial Public Class Form3
 
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -339,7 +341,7 @@ Partial Public Class Form3
     Private Sub btnLoad3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
-            ' First line only; a missing file is swallowed and the box keeps its text.
+            ' First line only; a missing file shows its message and the box keeps its text.
             Using reader1 As New IO.StreamReader("c:\temp\sequence3.txt")
                 line = reader1.ReadLine()
             End Using
@@ -350,13 +352,14 @@ Partial Public Class Form3
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub btnLoad4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
-            ' First line only; a missing file is swallowed and the box keeps its text.
+            ' First line only; a missing file shows its message and the box keeps its text.
             Using reader1 As New IO.StreamReader("c:\temp\sequence4.txt")
                 line = reader1.ReadLine()
             End Using
@@ -367,13 +370,14 @@ Partial Public Class Form3
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
 
     Private Sub btnLoad5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            ' First line only; a missing file is swallowed and the box keeps its text.
+            ' First line only; a missing file shows its message and the box keeps its text.
             Using reader1 As New IO.StreamReader("c:\temp\sequence5.txt")
                 line = reader1.ReadLine()
             End Using
@@ -384,6 +388,7 @@ Partial Public Class Form3
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -402,7 +407,7 @@ Partial Public Class Form3
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -421,7 +426,7 @@ Partial Public Class Form3
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -438,7 +443,7 @@ Partial Public Class Form3
             txtseq4.Text = ""
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -456,7 +461,7 @@ Partial Public Class Form3
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -466,7 +471,7 @@ Partial Public Class Form3
         Dim lineout As String
 
         ' If the write or the read-back throws, the catch skips everything after it. The ticks and
-        ' the staged sequence then stay as they were, and no message is shown.
+        ' the staged sequence then stay as they were, and the catch shows the error's message.
         Try
             Dim path As String = "c:\temp\sequence2.txt"
             Dim test As String = lblDefSeq.Text
@@ -608,7 +613,7 @@ Partial Public Class Form3
             ramp_ch36.Checked = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -752,7 +757,7 @@ Partial Public Class Form3
             ramp_ch36.Checked = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -895,7 +900,7 @@ Partial Public Class Form3
             ramp_ch36.Checked = False
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -6,8 +6,8 @@ Partial Public Class Form3
 
     ''' <summary>
     ''' Saves lblDefSeq.Text to slot 5, then resets the editor: list, the label and all 108 channel
-    ''' boxes (36 each of coke, mc and ramp). Every step is inside one Try with an empty Catch, so
-    ''' any failure silently stops the remaining steps and no message appears.
+    ''' boxes (36 each of coke, mc and ramp). Every step is inside one Try, so any failure stops
+    ''' the remaining steps and the Catch shows its message.
     ''' </summary>
     Private Sub btnNew5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'save the current sequence as sequence 5
         Try
@@ -154,6 +154,7 @@ Partial Public Class Form3
             ramp_ch35.Checked = False
             ramp_ch36.Checked = False
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -287,6 +288,7 @@ Partial Public Class Form3
             ramp_ch35.Checked = False
             ramp_ch36.Checked = False
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -420,6 +422,7 @@ Partial Public Class Form3
             ramp_ch35.Checked = False
             ramp_ch36.Checked = False
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -552,6 +555,7 @@ Partial Public Class Form3
             ramp_ch35.Checked = False
             ramp_ch36.Checked = False
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -684,6 +688,7 @@ Partial Public Class Form3
             ramp_ch35.Checked = False
             ramp_ch36.Checked = False
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -818,9 +823,11 @@ Partial Public Class Form3
             ramp_ch35.Checked = False
             ramp_ch36.Checked = False
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
-        ' This sits outside the Try, so it runs after every click, whether the save succeeded or
-        ' not. Each click creates another Form2 instance, and none is closed here.
+        ' This sits outside the Try and runs after each save that succeeded. Each such click
+        ' creates another Form2 instance, and none is closed here.
         Dim frm3 As New Form2
         frm3.Show()
     End Sub
@@ -830,8 +837,9 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub btnLoad6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'loads previous sequence 6 file into text box
         Try
-            ' A missing file throws here, and the empty Catch leaves txtseq6 showing its previous
-            ' text. The placeholder below appears only when the file exists but is empty.
+            ' A missing file throws here, and the Catch shows its message and leaves txtseq6
+            ' showing its previous text. The placeholder below appears only when the file exists
+            ' but is empty.
             Using reader As StreamReader = New StreamReader("c:\temp\sequence6.txt")
                 ' line is not declared in this method, so the value read stays set after the
                 ' handler returns.
@@ -849,6 +857,7 @@ Partial Public Class Form3
                 txtseq6.Font = New Font("Verdana", 9)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -858,7 +867,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub btnLoad7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) 'loads previous sequence 7 file into text box
         Try
-            ' A missing file leaves txtseq7 unchanged and shows no placeholder.
+            ' A missing file leaves txtseq7 unchanged and shows its message, not the placeholder.
             Using reader As StreamReader = New StreamReader("c:\temp\sequence7.txt")
                 ' Like btnLoad6, this writes the same non-local line, so the value stays set after
                 ' the handler returns.
@@ -872,6 +881,7 @@ Partial Public Class Form3
                 txtseq7.Font = New Font("Verdana", 9)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

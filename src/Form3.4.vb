@@ -9,7 +9,7 @@ Partial Public Class Form3
     Private Sub btnLoad8_Click(ByVal sender As System.Object, _
                                ByVal e As System.EventArgs)
         Dim sr As StreamReader
-        ' A missing file or a bad path throws here, and the empty Catch swallows it, so the box
+        ' A missing file or a bad path throws here, and the Catch shows its message, so the box
         ' keeps whatever text it already had.
         Try
             sr = New StreamReader("c:\temp\sequence8.txt")
@@ -31,7 +31,7 @@ Partial Public Class Form3
                 txtseq8.Font = New Font("Verdana", 9)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -52,7 +52,7 @@ Partial Public Class Form3
                 txtseq9.Font = New Font("Verdana", 9)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -73,7 +73,7 @@ Partial Public Class Form3
                 txtseq10.Font = New Font("Verdana", 9)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -87,14 +87,14 @@ Partial Public Class Form3
         ' The existence check stops WriteAllText from creating a file that was never saved.
         If File.Exists(path) Then
             ' This handler has no Try, so an IO error here, such as a locked or read-only file, is
-            ' raised to the caller instead of being swallowed as in the other clear buttons.
+            ' raised to the caller instead of being shown by a Catch as in the other clear buttons.
             File.WriteAllText(path, String.Empty)
         End If
     End Sub
 
     ''' <summary>
     ''' Same as btnClear6_Click for sequence7.txt, except that any exception from the check or the
-    ''' write is swallowed.
+    ''' write is caught and its message shown.
     ''' </summary>
     Private Sub btnClear7_Click(ByVal sender As System.Object, _
                                ByVal e As System.EventArgs)
@@ -104,7 +104,7 @@ Partial Public Class Form3
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -119,7 +119,7 @@ Partial Public Class Form3
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -134,7 +134,7 @@ Partial Public Class Form3
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -149,7 +149,7 @@ Partial Public Class Form3
                 File.WriteAllText(path, String.Empty)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
