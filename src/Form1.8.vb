@@ -162,7 +162,7 @@ Partial Public Class Form1
             End If
 
         Catch Ex As Exception
-
+            MsgBox(Ex.Message)
         End Try
     End Sub
 
