@@ -45,6 +45,7 @@ Public Class SequenceTests
         Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
         Using window As Form = Ui.Open("Form1")
             Dim slot As Control = window.Controls.Find("txtseq2", True).Single()
+            Assert.Single(Ui.Answering(Sub() CType(window.Controls.Find("btnLoad1", True).Single(), Button).PerformClick()), Function(m) m.Contains("sequence1.txt"))
             Tick(window, "mc_ch5", "mc_ch17")
             Assert.Equal({"Saved as Sequence 2"}, Ui.Answering(Sub() CType(window.Controls.Find("btnNew2", True).Single(), Button).PerformClick()))
             Assert.Equal(" M-5 , M-17 ,", File.ReadAllText("c:\temp\sequence2.txt"))
