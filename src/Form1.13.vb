@@ -158,7 +158,7 @@ Partial Public Class Form1
         lblDefSeq.Text = finalValue.ToString
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim myform2 As Form2 = New Form2       'Form2は追加した新しいフォームのオブジェクト名
         ' Show is modeless and returns at once, and each click makes a new Form2, so several can
         ' be open together.

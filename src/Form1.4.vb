@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' Saves the sequence built so far, shows it back in txtseq1 and starts a new sequence. An
     ''' empty label does nothing and shows no message.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnNew1.Click
+    Private Sub btnNew1_Click(sender As Object, e As EventArgs) Handles btnNew1.Click
         Try
             ' WriteAllText creates this file or overwrites it, so only the latest sequence is
             ' kept.

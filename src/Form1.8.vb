@@ -141,7 +141,7 @@ Partial Public Class Form1
     ''' Loads slot 1 from c:\temp\sequence1.txt into txtseq1. The other Load handlers repeat this
     ''' for their own file and textbox.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad1.Click
+    Private Sub btnLoad1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad1.Click
         Dim line1 As String
         Try
             ' Only the first line of the file is shown. A missing file or folder throws here and
@@ -169,7 +169,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Empties slot 1's file and textbox, and also the label of the sequence being built.
     ''' </summary>
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear1.Click
+    Private Sub btnClear1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear1.Click
         Try
 
             path = "c:\temp\sequence1.txt"

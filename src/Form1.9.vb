@@ -107,7 +107,7 @@ Partial Public Class Form1
     ''' Bound to Click, not CheckedChanged, so setting Checked in code below does not re-enter this
     ''' handler. A CheckBox toggles before raising Click, so Checked here is already the new state.
     ''' </summary>
-    Private Sub coke_ch17_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch17.Click
+    Private Sub coke_ch17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch17.Click
         Try
             If coke_ch17.Checked Then
 
@@ -173,7 +173,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same rules as coke_ch17, for C-18, also wrapped in a Try with an empty Catch.
     ''' </summary>
-    Private Sub coke_ch18_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch18.Click
+    Private Sub coke_ch18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch18.Click
         Try
             If coke_ch18.Checked Then
 
@@ -224,7 +224,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same rules as coke_ch17, for C-19, but with no Try, so any exception here reaches the form.
     ''' </summary>
-    Private Sub coke_ch19_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch19.Click
+    Private Sub coke_ch19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch19.Click
         If coke_ch19.Checked Then
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
@@ -270,7 +270,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same rules as coke_ch19, for C-20, also with no Try.
     ''' </summary>
-    Private Sub coke_ch20_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch20.Click
+    Private Sub coke_ch20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch20.Click
         If coke_ch20.Checked Then
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
@@ -316,7 +316,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same rules as coke_ch19, for C-21, also with no Try.
     ''' </summary>
-    Private Sub coke_ch21_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch21.Click
+    Private Sub coke_ch21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch21.Click
         If coke_ch21.Checked Then
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _
@@ -362,7 +362,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same rules as coke_ch19, for C-22, also with no Try.
     ''' </summary>
-    Private Sub coke_ch22_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch22.Click
+    Private Sub coke_ch22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles coke_ch22.Click
         If coke_ch22.Checked Then
 
             If list.Contains(" M-1 ,") Or list.Contains(" M-2 ,") Or list.Contains(" M-3 ,") Or list.Contains(" M-4 ,") Or list.Contains(" M-5 ,") Or _

@@ -50,7 +50,7 @@ Public Class Form2
     Dim currdatetime_dev2 As Date
     Dim currdatetime_dev3 As Date
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         getContData = False
         ' Disposing bw1 ends its loop and closes the port (BW1_Disposed).
         bw1.Dispose()
@@ -59,11 +59,11 @@ Public Class Form2
     ''' <summary>
     ''' Stops new polling passes before the form closes; a pass already running still finishes.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         getContData = False
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the width is widened: a height of 700 cut off the sequence panel with its Ok button.
         Me.Width = 2400
         Me.Location = New Point(0, 0)

@@ -270,7 +270,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoad1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
             Dim line As String
@@ -295,7 +295,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClear1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         Try
 

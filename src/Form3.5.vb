@@ -70,7 +70,7 @@ Partial Public Class Form3
     End Sub
 
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
         Dim secondForm As New Form2
         'us the Show method to instantiate as non modal
         secondForm.Show()

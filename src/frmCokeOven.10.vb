@@ -184,7 +184,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
         Flag_Write_Emissivity = True
         Write_Emissivity_Segment()
     End Sub
-    Private Sub txt_emiss_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_emiss.Click
+    Private Sub txt_emiss_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_emiss.Click
         txt_emiss.BackColor = System.Drawing.Color.FromArgb(color4(0), color4(1), color4(2))
         Flag_Read = False
         Flag_Write_Emissivity = True
@@ -488,7 +488,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
         End If
     End Sub
 
-    Private Sub btnConnectNew_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnectNew.Click
+    Private Sub btnConnectNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConnectNew.Click
 
         Try
 

@@ -17,7 +17,7 @@ Partial Public Class frmCokeOven
     ''' Wired to Click rather than CheckedChanged, so it runs only on a user click; setting Checked
     ''' in code below never re-enters these handlers.
     ''' </summary>
-    Private Sub rdBtndblBattery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtndblBattery.Click
+    Private Sub rdBtndblBattery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtndblBattery.Click
         ' Switches to the double-battery layout and clears every cycle, battery and method choice,
         ' so the user has to pick them again in order: cycle, then battery, then method.
         ListView1.Visible = True
@@ -60,7 +60,7 @@ Partial Public Class frmCokeOven
     ''' Switches to the single-battery layout: the cycle panel enabled, the battery and method panels
     ''' shown, the battery pairs and double methods hidden, and every earlier choice cleared.
     ''' </summary>
-    Private Sub rdBtnSingleBattery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnSingleBattery.Click
+    Private Sub rdBtnSingleBattery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnSingleBattery.Click
         ListView1.Visible = True
         XpPanel2.Visible = True
         ListView2.Visible = False
@@ -100,7 +100,7 @@ Partial Public Class frmCokeOven
     ''' Picking a cycle count enables the battery choices and clears later choices, because the row
     ''' mapping in the method handler depends on the cycle count.
     ''' </summary>
-    Private Sub rdBtn1Cycle_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtn1Cycle.Click
+    Private Sub rdBtn1Cycle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtn1Cycle.Click
         Panel3.Enabled = True
         Panel5.Enabled = True
         rdBtnA.Checked = False
@@ -117,7 +117,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub rdBtn2Cycle_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtn2Cycle.Click
+    Private Sub rdBtn2Cycle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtn2Cycle.Click
         Panel3.Enabled = True
         Panel5.Enabled = True
         rdBtnA.Checked = False
@@ -138,7 +138,7 @@ Partial Public Class frmCokeOven
     ''' Picking a battery enables the method panel and clears the method choices, so an export
     ''' always matches the battery currently shown.
     ''' </summary>
-    Private Sub rdBtnA_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnA.Click
+    Private Sub rdBtnA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnA.Click
         Panel4.Enabled = True
         ListView2.Items.Clear()
         FillForBatteryA()
@@ -152,7 +152,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub rdBtnB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnB.Click
+    Private Sub rdBtnB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnB.Click
         Panel4.Enabled = True
         ListView2.Items.Clear()
         FillForBatteryB()
@@ -166,7 +166,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub rdBtnC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnC.Click
+    Private Sub rdBtnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnC.Click
         Panel4.Enabled = True
         ListView2.Items.Clear()
         FillForBatteryC()
@@ -180,7 +180,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub rdBtnD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnD.Click
+    Private Sub rdBtnD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnD.Click
         Panel4.Enabled = True
         ListView2.Items.Clear()
         FillForBatteryD()
@@ -198,7 +198,7 @@ Partial Public Class frmCokeOven
     ''' A-to-B and C-to-D allow only double-battery methods 1 and 2. B-to-A and D-to-C allow only 3
     ''' and 4. Only this pair refills the table here.
     ''' </summary>
-    Private Sub rdBtnAtoB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnAtoB.Click
+    Private Sub rdBtnAtoB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnAtoB.Click
         Panel6.Enabled = True
         FillForBatteryAB()
         rdBtnMethod1DobBattery.Enabled = True
@@ -211,7 +211,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnBtoA.Click
+    Private Sub rdBtnBtoA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnBtoA.Click
         Panel6.Enabled = True
         rdBtnMethod4DobBattery.Enabled = True
         rdBtnMethod3DobBattery.Enabled = True
@@ -223,7 +223,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnCtoD.Click
+    Private Sub rdBtnCtoD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnCtoD.Click
         Panel6.Enabled = True
         rdBtnMethod1DobBattery.Enabled = True
         rdBtnMethod2DobBattery.Enabled = True
@@ -235,7 +235,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnDtoC.Click
+    Private Sub rdBtnDtoC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnDtoC.Click
         Panel6.Enabled = True
         rdBtnMethod4DobBattery.Enabled = True
         rdBtnMethod3DobBattery.Enabled = True
@@ -247,7 +247,7 @@ Partial Public Class frmCokeOven
         rdBtnMethod4DobBattery.Checked = False
     End Sub
 
-    Private Sub rdMethod1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod1.Click
+    Private Sub rdMethod1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod1.Click
         rdBtnMethod2DobBattery.Checked = False
         rdBtnMethod3DobBattery.Checked = False
         rdBtnMethod4DobBattery.Checked = False

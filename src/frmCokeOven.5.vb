@@ -6,7 +6,7 @@ Partial Public Class frmCokeOven
     ''' <summary>
     ''' Rebuilds the oven rows for the checked battery and places the readings in walking order 2.
     ''' </summary>
-    Private Sub rdMethod2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod2.Click
+    Private Sub rdMethod2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod2.Click
         rdBtnMethod1DobBattery.Checked = False
         rdBtnMethod3DobBattery.Checked = False
         rdBtnMethod4DobBattery.Checked = False
@@ -187,7 +187,7 @@ Partial Public Class frmCokeOven
     ''' <summary>
     ''' Same as order 2, but with the readings placed in walking order 3.
     ''' </summary>
-    Private Sub rdMethod3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod3.Click
+    Private Sub rdMethod3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod3.Click
         rdBtnMethod2DobBattery.Checked = False
         rdBtnMethod1DobBattery.Checked = False
         rdBtnMethod4DobBattery.Checked = False
@@ -342,7 +342,7 @@ Partial Public Class frmCokeOven
     ''' <summary>
     ''' Same as order 2, but with the readings placed in walking order 4.
     ''' </summary>
-    Private Sub rdMethod4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod4.Click
+    Private Sub rdMethod4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdMethod4.Click
         rdBtnMethod2DobBattery.Checked = False
         rdBtnMethod3DobBattery.Checked = False
         rdBtnMethod1DobBattery.Checked = False

@@ -204,7 +204,7 @@ Partial Public Class frmCokeOven
     ''' <summary>
     ''' Runs on every click and rebuilds both lists, their averages and the ListView5 summary.
     ''' </summary>
-    Private Sub rdBtnMethod1DobBattery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnMethod1DobBattery.Click
+    Private Sub rdBtnMethod1DobBattery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnMethod1DobBattery.Click
         Dim average_B, average_A, average_D, average_C As Decimal
         Dim sum_B, sum_A, sum_D, sum_C As Decimal
         Dim loopCounter_A As Integer = 0L

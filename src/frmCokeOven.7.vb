@@ -16,7 +16,7 @@ Partial Public Class frmCokeOven
     ''' row to each list and builds a combined seven-column table in ListView5. Each record is
     ''' comma-separated, and its fourth field is the reading shown.
     ''' </summary>
-    Private Sub rdBtnMethod2DobBattery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnMethod2DobBattery.Click
+    Private Sub rdBtnMethod2DobBattery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnMethod2DobBattery.Click
 
         Me.XpPanel2.Visible = False
         Me.ListView2.Visible = False

@@ -1,7 +1,7 @@
 Partial Public Class frmCokeOven
     Inherits System.Windows.Forms.Form
 
-    Private Sub rdBtnMethod3DobBattery_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnMethod3DobBattery.Click
+    Private Sub rdBtnMethod3DobBattery_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdBtnMethod3DobBattery.Click
         XpPanel2.Visible = False
         ListView2.Visible = False
         XpPanelListView2.Visible = False
