@@ -20,14 +20,11 @@ Partial Public Class Form1
         Try
             ' WriteAllText creates this file or overwrites it, so only the latest sequence is
             ' kept.
-            Dim url As String = "c:\temp\sequence1.txt"
+            Dim path As String = "c:\temp\sequence1.txt"
             If Not lblDefSeq.Text = "" Then
-                Dim xy As String
-                xy = lblDefSeq.Text
-
                 ' If this write or the read below throws, the Catch shows its message and the
                 ' label and list keep their contents.
-                File.WriteAllText(url, xy)
+                File.WriteAllText(path, lblDefSeq.Text)
                 seq = ""
 
                 ' Reads back from the same path just written. Every token is built without line

@@ -202,9 +202,9 @@ Public Class Form2
                 FlagError = False
                 If spMeter.IsOpen Then
                     Debug.Print(Port)
-                    Dim zs As String = Chr(&H2) & "COUNT" & Chr(&H3) & "8C"
+                    Dim countCommand As String = Chr(&H2) & "COUNT" & Chr(&H3) & "8C"
                     Try
-                        spMeter.WriteLine(zs)
+                        spMeter.WriteLine(countCommand)
                     Catch ex As Exception
                         FlagError = True
                     End Try
@@ -355,15 +355,15 @@ Public Class Form2
                         ' This runs on bw1's thread: the row is built here and added to ListView1
                         ' on the form's thread (Invoke), so it never races the form's own use.
                         Control.CheckForIllegalCrossThreadCalls = False
-                        Dim abc As Integer = list.Count - 1
+                        Dim lastReply As Integer = list.Count - 1
                         ' S/No is 1-based, while the memory index sent is 0-based.
                         Dim row As New ListViewItem(CStr(ind + 1))
                         ' Replies of 20 characters or fewer leave a row holding only its number.
                         ' Longer ones are split on single spaces, and fields 2, 4, 6 and 8 become
                         ' subitems. The fourth of these lands past the last column and is not
                         ' shown. A reply with fewer fields adds no row, and the next pass asks again.
-                        If list(abc).ToString.Length > 20 Then
-                            s = Split(list(abc), " ")
+                        If list(lastReply).ToString.Length > 20 Then
+                            s = Split(list(lastReply), " ")
                             Debug.Print(ind)
                             row.SubItems.Add(s(2)) 'Temp Added
                             row.SubItems.Add(s(4)) ' Date Added
@@ -572,12 +572,12 @@ Public Class Form2
 
             Next
         End With
-        Dim ten As Decimal
-        Dim btn As Decimal
-        Dim twe As Decimal
+        Dim tempMc As Decimal
+        Dim tempcoke As Decimal
+        Dim temprmp As Decimal
         For k = 0 To Me.listMachin.Items.Count - 1
-            If Decimal.TryParse(Me.listMachin.Items(k).SubItems(1).Text, ten) Then
-                totMc += ten
+            If Decimal.TryParse(Me.listMachin.Items(k).SubItems(1).Text, tempMc) Then
+                totMc += tempMc
             End If
         Next
 
@@ -586,15 +586,15 @@ Public Class Form2
         If listMachin.Items.Count > 0 Then lblMcAvg.Text = totMc / listMachin.Items.Count
 
         For t = 0 To Me.listCoke.Items.Count - 1
-            If Decimal.TryParse(Me.listCoke.Items(t).SubItems(1).Text, btn) Then
-                totcoke += btn
+            If Decimal.TryParse(Me.listCoke.Items(t).SubItems(1).Text, tempcoke) Then
+                totcoke += tempcoke
             End If
         Next
         If listCoke.Items.Count > 0 Then lblCokeAvg.Text = totcoke / (Me.listCoke.Items.Count)
 
         For u = 0 To Me.listRamp.Items.Count - 1
-            If Decimal.TryParse(Me.listRamp.Items(u).SubItems(1).Text, twe) Then
-                totrmp += twe
+            If Decimal.TryParse(Me.listRamp.Items(u).SubItems(1).Text, temprmp) Then
+                totrmp += temprmp
             End If
         Next
         If listRamp.Items.Count > 0 Then lblRampAvg.Text = totrmp / (Me.listRamp.Items.Count)

@@ -300,7 +300,7 @@ Partial Public Class frmCokeOven
             If readTempArray.Count >= 57 Then
 
                 Dim j As Integer = 0
-                For i = 0 To CInt(Me.ListView2.Items.Count - 1) Step 2
+                For i = 0 To Me.ListView2.Items.Count - 1 Step 2
                     SplitLine = Split(CStr(readTempArray(j)), ",")
                     Me.ListView2.Items(i).SubItems(2).Text = SplitLine(3)
                     j += 1
@@ -322,7 +322,7 @@ Partial Public Class frmCokeOven
             If readTempArray.Count >= 114 Then
 
                 Dim j As Integer = 0
-                For i = 0 To CInt(Me.ListView2.Items.Count - 1) Step 2
+                For i = 0 To Me.ListView2.Items.Count - 1 Step 2
                     SplitLine = Split(CStr(readTempArray(j)), ",")
                     Me.ListView2.Items(i).SubItems(2).Text = SplitLine(3)
                     j += 1
@@ -339,7 +339,7 @@ Partial Public Class frmCokeOven
                 ' index from 57 to 113 is used exactly once.
                 Dim k As Integer = 0
                 k = 57
-                For o = 1 To CInt(Me.ListView2.Items.Count - 1) Step 2
+                For o = 1 To Me.ListView2.Items.Count - 1 Step 2
                     SplitLine = Split(CStr(readTempArray(k)), ",")
                     Me.ListView2.Items(o).SubItems(2).Text = SplitLine(3)
                     k += 1
@@ -363,7 +363,7 @@ Partial Public Class frmCokeOven
         Dim tempAvgMech As Integer = 0
         Dim tempAvgElec As Integer = 0
 
-        For i = 0 To CInt(Me.ListView2.Items.Count - 1)
+        For i = 0 To Me.ListView2.Items.Count - 1
             If Decimal.TryParse(Me.ListView2.Items(i).SubItems(1).Text, temp1) Then
                 tempAvgMech += temp1
                 noOfItem += 1
@@ -379,7 +379,7 @@ Partial Public Class frmCokeOven
 
         ' The counter is shared with the first column, so it must be reset here.
         noOfItem = 0
-        For i = 0 To CInt(Me.ListView2.Items.Count - 1)
+        For i = 0 To Me.ListView2.Items.Count - 1
             If Decimal.TryParse(Me.ListView2.Items(i).SubItems(2).Text, temp2) Then
                 tempAvgElec += temp2
                 noOfItem += 1

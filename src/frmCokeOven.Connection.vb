@@ -69,7 +69,7 @@ Partial Public Class frmCokeOven
             End If
             With spMeter
                 .PortName = port
-                .BaudRate = 19200
+                .BaudRate = BaudRate
                 .Parity = Parity.None
                 .DataBits = 8
                 .StopBits = StopBits.One
@@ -88,7 +88,7 @@ Partial Public Class frmCokeOven
 
                     ' The port is accepted only when the value this port returns for the event count
                     ' is numeric. Any other port is closed on the next pass.
-                    Read_Segment_rev1(cmd_ReadSegment30, "01", 19200, DeviceAdd, spMeter) 'for reading data from meter first read no. of events
+                    Read_Segment_rev1(cmd_ReadSegment30, "01", BaudRate, DeviceAdd, spMeter) 'for reading data from meter first read no. of events
                     If Data_Array.Count > 0 Then
                         NoOfEvents_Array.Clear()
                         NoOfEvents_Array.Add(Data_Array(0))
@@ -115,7 +115,7 @@ Partial Public Class frmCokeOven
         End If
         Try
             With spMeter
-                .BaudRate = 19200
+                .BaudRate = BaudRate
                 .Parity = Parity.None
                 .DataBits = 8
                 .StopBits = StopBits.One
@@ -182,7 +182,7 @@ Partial Public Class frmCokeOven
         Dim listx2 As ArrayList
         If spMeter.IsOpen Then
 
-            Read_Segment_rev1(cmd_ReadSegment30, "01", 19200, DeviceAdd, spMeter) ''new code AS PER MT500 MANUAL
+            Read_Segment_rev1(cmd_ReadSegment30, "01", BaudRate, DeviceAdd, spMeter) ''new code AS PER MT500 MANUAL
             If Data_Array.Count > 0 Then
                 NoOfEvents_Array.Clear()
                 NoOfEvents_Array.Add(Data_Array(0))
@@ -200,7 +200,7 @@ Partial Public Class frmCokeOven
                 ' by the read above.
                 For cnt As Integer = 0 To CInt(NoOfEvents_Array(0)) - 1
 
-                    strArr = Read_Segment_rev11(cmd_ReadSegment31, cnt, 19200, DeviceAdd, spMeter)
+                    strArr = Read_Segment_rev11(cmd_ReadSegment31, cnt, BaudRate, DeviceAdd, spMeter)
 
 
                     ProgressBar1.PerformStep()

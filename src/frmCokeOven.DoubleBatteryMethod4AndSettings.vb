@@ -444,7 +444,7 @@ Partial Public Class frmCokeOven
         Try
             ' The device takes emissivity times 1000 as hex. For example, 0.95 gives 950, which is
             ' "3B6".
-            Write_Segment_rev1("040001", Hex(Convert.ToDouble(txt_emiss.Value) * 1000), 19200, 1, spMeter)
+            Write_Segment_rev1(cmd_Segment4 & "01", Hex(Convert.ToDouble(txt_emiss.Value) * 1000), BaudRate, DeviceAdd, spMeter)
             If WriteSucessful = True Then
 
                 ' The cached value changes only when WriteSucessful is set after the write.
@@ -473,7 +473,7 @@ Partial Public Class frmCokeOven
         ' device's code order.
         stritem = cmb_tCL1.SelectedIndex
 
-        Write_Segment_rev1("030301", Hex(CDbl(stritem)), 19200, 1, spMeter)
+        Write_Segment_rev1(cmd_ReadSegment3 & "01", Hex(CDbl(stritem)), BaudRate, DeviceAdd, spMeter)
 
         If WriteSucessful = True Then
             tCL_Array(0) = stritem
@@ -496,7 +496,7 @@ Partial Public Class frmCokeOven
             stritem = 1
         End If
 
-        Write_Segment_rev1("020101", Hex(stritem), 19200, 1, spMeter)
+        Write_Segment_rev1("020101", Hex(stritem), BaudRate, DeviceAdd, spMeter)
         If WriteSucessful Then
             Unit_Array(0) = cmbUnit.Text
             ' After a unit change the range is read again, so txt_basicrange is shown in the new
@@ -512,7 +512,7 @@ Partial Public Class frmCokeOven
 
     Private Sub Unit_Conversion()
         ' Data_Array is only used when no port or pyrometer error flag is set.
-        Read_Segment_rev1(cmd_ReadSegment1, "02", 19200, 1, spMeter)
+        Read_Segment_rev1(cmd_ReadSegment1, "02", BaudRate, DeviceAdd, spMeter)
         If Flag_PortErr_PyrometerErrCode = False Then
             ' The device values are offset by 273 to get Celsius. For example, 1273 becomes 1000.
             Data_Array(0) = Convert.ToString(Data_Array(0) - 273)

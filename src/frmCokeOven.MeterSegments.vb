@@ -37,7 +37,7 @@ Public Function Write_Segment_rev1(ByVal cmd As String, ByVal items As String, B
         strchksum = Mid(Hex(ckSum + 3), 2, 2)
         ' Frame layout is STX, data, ETX, checksum, NUL. The NUL matches the port's NewLine, which
         ' ReadLine uses as the reply terminator.
-        strcmd = New String(("" & Chr(2)) & strData & Chr(3) & strchksum) & Chr(0)
+        strcmd = Chr(2) & strData & Chr(3) & strchksum & Chr(0)
         Try
             ' Clears stale input so an earlier reply cannot be taken as the acknowledgement of
             ' this frame.
@@ -168,7 +168,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
     ''' Asks the meter to erase its stored events by writing 0 to their count (segment 30, item 0).
     ''' </summary>
     Private Sub Write_Segment_ForClearMem()
-        Write_Segment_rev1(cmd_ReadSegment30 & "01", "0", 19200, DeviceAdd, spMeter)
+        Write_Segment_rev1(cmd_ReadSegment30 & "01", "0", BaudRate, DeviceAdd, spMeter)
     End Sub
     Private Sub cmbUnit_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbUnit.SelectionChangeCommitted
         Flag_Read = False
@@ -200,7 +200,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
         Try
 
 
-            Read_Segment_rev1(cmd_Segment19, "02", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_Segment19, "02", BaudRate, DeviceAdd, spMeter)
 
             If Flag_PortErr_PyrometerErrCode = False Then
                 SWVer_Array.Add(Data_Array(0))
@@ -210,7 +210,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
                 txt_SWVer.Text = SWVerArray(1)
                 Thread.Sleep(10)
             End If
-            Read_Segment_rev1(cmd_ReadSegment2, "05", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_ReadSegment2, "05", BaudRate, DeviceAdd, spMeter)
             If Flag_PortErr_PyrometerErrCode = False Then
                 UnitArray(0) = cmbUnit
                 If Data_Array(1) = 0 Then
@@ -225,7 +225,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
 
             End If
 
-            Read_Segment_rev1(cmd_ReadSegment0, "08", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_ReadSegment0, "08", BaudRate, DeviceAdd, spMeter)
             If Flag_PortErr_PyrometerErrCode = False Then
 
                 If Unit_Array(0) = deg + Unit_F Then
@@ -242,7 +242,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
                 End If
 
             End If
-            Read_Segment_rev1(cmd_ReadSegment1, "08", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_ReadSegment1, "08", BaudRate, DeviceAdd, spMeter)
             If Flag_PortErr_PyrometerErrCode = False Then
 
                 ' The device reports these temperatures offset by 273, so 573 becomes 300. The
@@ -276,7 +276,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
                     txt_basicrange.BeginInvoke(New SetControlTextInvoker(AddressOf SetControlText), T_Min_MaxArray)
                 End If
             End If
-            Read_Segment_rev1(cmd_Segment4, "02", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_Segment4, "02", BaudRate, DeviceAdd, spMeter)
             If Flag_PortErr_PyrometerErrCode = False Then
                 ' Emissivity and slope are sent in thousandths, so 950 becomes 0.95.
                 Emiss_Array.Add(Convert.ToString(Data_Array(0) / 1000))
@@ -291,7 +291,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
                 txt_emiss.BeginInvoke(New SetControlNumericTextInvoker(AddressOf SetNumericControlText), EmissArray)
             End If
 
-            Read_Segment_rev1(cmd_Segment14, "01", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_Segment14, "01", BaudRate, DeviceAdd, spMeter)
             If Flag_PortErr_PyrometerErrCode = False Then
 
                 ' Any model name not starting with "AST" gets CompID as a prefix.
@@ -311,7 +311,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
 
             End If
 
-            Read_Segment_rev1(cmd_ReadSegment3, "01", 19200, DeviceAdd, spMeter)
+            Read_Segment_rev1(cmd_ReadSegment3, "01", BaudRate, DeviceAdd, spMeter)
             If Flag_PortErr_PyrometerErrCode = False Then
                 tCL_Array.Add(Data_Array(0))
                 tCLArray2(0) = cmb_tCL1
@@ -503,7 +503,7 @@ Public Function Read_Segment_rev1(ByVal cmd As String, ByVal items As String, By
                 .PortName = cmbPortNames.SelectedItem.ToString
 
                 Debug.Print(spMeter.PortName)
-                .BaudRate = 19200
+                .BaudRate = BaudRate
                 .Parity = System.IO.Ports.Parity.None
                 .DataBits = 8
                 .StopBits = System.IO.Ports.StopBits.One
