@@ -828,8 +828,8 @@ Partial Public Class Form3
         End Try
         ' This sits outside the Try and runs after each save that succeeded. Each such click
         ' creates another Form2 instance, and none is closed here.
-        Dim frm3 As New Form2
-        frm3.Show()
+        Dim myform2 As New Form2
+        myform2.Show()
     End Sub
     ''' <summary>
     ''' Shows the first line of slot 6's file in txtseq6. It does not touch list, lblDefSeq, seq or
