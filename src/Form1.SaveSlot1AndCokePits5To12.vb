@@ -29,7 +29,7 @@ Partial Public Class Form1
 
                 ' Reads back from the same path just written. Every token is built without line
                 ' breaks, so the first line holds the whole sequence.
-                Dim sr As StreamReader = New StreamReader("c:\temp\sequence1.txt")
+                Dim sr As StreamReader = New StreamReader(path)
                 Dim line As String
 
                 ' Using closes the reader after the single line is read, so the file is not left
